@@ -1,0 +1,15 @@
+Friend Class StreamBuffers
+	Private Shared primaryBuffer, secondaryBuffer As IO.MemoryStream
+	Private Shared syncRoot As Object
+	Private Shared upperBound, lowerBound As Integer
+
+	Shared Sub New()
+		upperBound = Int32.MaxValue
+		lowerBound = Int32.MinValue
+		primaryBuffer = Nothing
+		secondaryBuffer = Nothing
+		' Bounds start at the full Integer range and both buffers start empty.
+		syncRoot = New Object()
+	End Sub
+
+End Class
