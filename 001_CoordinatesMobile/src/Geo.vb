@@ -1115,7 +1115,7 @@ Public Class Geo
             'page 12-4
             Dim DeltaNord As Double = Sigma - M0 + Ni * Tan(F) * (A * A / 2 + (5 - tan2 + 6 * C) * A * A * A * A / 24)
             'equazione #68 page 12-4
-            Est = E0 + Ni * (A - tan2 * A * A * A / 6 - (8 - tan2 * 8 * C) * tan2 * A * A * A * A * A / 120)
+            Est = E0 + Ni * (A - tan2 * A * A * A / 6 - (8 - tan2 + 8 * C) * tan2 * A * A * A * A * A / 120)
             Nord = N0 + DeltaNord
 
             Return True
@@ -1209,7 +1209,7 @@ Public Class Geo
             'equation #71 page 12-5
             Ro2 = Asse * (1 - ecc2) / (1 - ecc2 * Sin(F) * Sin(F)) ^ (1.5)
             'equazione #68 page 12-4
-            Est = E0 + Ni * (A - tan2 * A * A * A / 6 - (8 - tan2 * 8 * C) * tan2 * A * A * A * A * A / 120)
+            Est = E0 + Ni * (A - tan2 * A * A * A / 6 - (8 - tan2 + 8 * C) * tan2 * A * A * A * A * A / 120)
             ' This differs from Cassini_Soldner_From_Geographic_To_Cartesian only here: the
             ' northing drops Sigmaf³/(6·ρ·ν).
             Nord = N0 + Sigmaf - (Sigmaf * Sigmaf * Sigmaf) / (6 * Ro2 * Ni)
@@ -1261,6 +1261,7 @@ Public Class Geo
 
             Dim tan2 As Double = Tan(Fi1_i) * Tan(Fi1_i)
             Dim W As Double = ecc2 * Sin(Fi1_i) * Sin(Fi1_i)
+            Ni1 = Asse / Sqrt(1 - W)
             Ro1 = Asse * (1 - ecc2) / (1 - W) ^ (3 / 2)
             A = (Est - E0) / Ni1
             'equation 70 page 12-5
@@ -1401,9 +1402,8 @@ Public Class Geo
             tau = Log(csilat + (Sqrt(csilat * csilat + 1)))
             'equazione #34 page 8-2a
             csilat = Ecc * Sin(F)
-            ' Log((1/x + 1)/(1/x - 1))/2 equals atanh(x) for 0 < |x| < 1. Because it is written
-            ' with 1/x, x must not be zero.
-            U = Log((1 / csilat + 1) / (1 / csilat - 1)) / 2
+            ' Log((1 + x)/(1 - x))/2 equals atanh(x) for |x| < 1, x = 0 included.
+            U = Log((1 + csilat) / (1 - csilat)) / 2
             'equ 8-3c
             csiT = tau - Ecc * U
             'equation #37 page 8-2a
@@ -1418,8 +1418,8 @@ Public Class Geo
             csilat = Deltacsi
             'FUNZIONI IPERBOLICHE SOSTITUITE CON
             'LA FUNZIONE ATANH=(LOG((1+x)/(1-x)))/(2)
-            B = Log((1 / csilat + 1) / (1 / csilat - 1)) / 2
-            ' B here is atanh(Deltacsi) through the same 1/x form. The cosh and sinh terms are
+            B = Log((1 + csilat) / (1 - csilat)) / 2
+            ' B here is atanh(Deltacsi) through the same form. The cosh and sinh terms are
             ' built from powers of Math.E.
             cosh1 = (E ^ B + E ^ (-B)) / 2
             'FUNZIONI IPERBOLICHE DEL 2 ORDINE
@@ -1543,7 +1543,7 @@ Public Class Geo
             For ii = 1 To 4
                 tanhQ = (E ^ Qs - E ^ (-Qs)) / (E ^ Qs + E ^ (-Qs))
                 tanBeta = Ecc * tanhQ
-                atanhQ = Log((1 / tanBeta + 1) / (1 / tanBeta - 1)) / 2
+                atanhQ = Log((1 + tanBeta) / (1 - tanBeta)) / 2
                 eQ = Ecc * atanhQ
                 Qs = Q0 + eQ
             Next
@@ -1610,7 +1610,7 @@ Public Class Geo
             tau = Log(csilat + (Sqrt(csilat * csilat + 1)))
             'equazione #34 page 8-2a
             csilat = Ecc * Sin(F)
-            U = Log((1 / csilat + 1) / (1 / csilat - 1)) / 2
+            U = Log((1 + csilat) / (1 - csilat)) / 2
             'equ 8-3c
             csiT = tau - Ecc * U
             'equation #37 page 8-2a
@@ -1624,7 +1624,7 @@ Public Class Geo
             csilat = Deltacsi
             'FUNZIONI IPERBOLICHE SOSTITUITE CON
             'LA FUNZIONE ATANH=(LOG((1+x)/(1-x)))/(2)
-            Beta = Log((1 / csilat + 1) / (1 / csilat - 1)) / 2
+            Beta = Log((1 + csilat) / (1 - csilat)) / 2
             cosh1 = (E ^ Beta + E ^ (-Beta)) / 2
             'FUNZIONI IPERBOLICHE DEL 2 ORDINE
             cosh2 = (E ^ (2 * Beta) + E ^ (-(2 * Beta))) / 2
@@ -1656,9 +1656,8 @@ Public Class Geo
             'equatio 36 page 8-2a
             csiA = (Beta + Sigmaa5 + Sigmaa6 + Sigmaa7 + Sigmaa8)
 
-            ' Westing is built like the easting of the east/north form; only the northing sign is
-            ' reversed to give a southing.
-            Ovest = (E0 + k0 * n * csiA)
+            ' Westing and southing grow opposite to the easting and northing of the east/north form.
+            Ovest = (E0 - k0 * n * csiA)
             Sud = (N0 - k0 * (n * SigmaSigma - X1))
 
             Return True
@@ -1697,7 +1696,7 @@ Public Class Geo
             Dim h4 As Double = s9807.h4
             Dim S0 As Double = s9807.S0
 
-            CSIi1_i = (Est - E0) / (B * k0)
+            CSIi1_i = (E0 - Est) / (B * k0)
             ' Southing grows downward, so the offset is N0 − Nord, the reverse of the east/north
             ' inverse.
             csi1 = (N0 - Nord + k0 * S0) / (B * k0)
@@ -1739,7 +1738,7 @@ Public Class Geo
             For ii = 1 To 4
                 tanhQ = (E ^ Qs - E ^ (-Qs)) / (E ^ Qs + E ^ (-Qs))
                 tanBeta = Ecc * tanhQ
-                atanhQ = Log((1 / tanBeta + 1) / (1 / tanBeta - 1)) / 2
+                atanhQ = Log((1 + tanBeta) / (1 - tanBeta)) / 2
                 eQ = Ecc * atanhQ
                 Qs = Q0 + eQ
             Next
@@ -2632,7 +2631,7 @@ Public Class Geo
             ' DeltaN
             DeltaN = Nord - N0
 
-            If s9818.M0 = DeltaN Then
+            If s9818.M0 + DeltaN = 0 Then
                 F = 0
                 L = L0 + DeltaE / AsseA
 
@@ -2869,7 +2868,7 @@ Public Class Geo
                 T1 = -F0 / 2
             End If
 
-            X1 = Tan(PI / 4 + T1) / ((1 + Ecc * Sin(F0)) / (1 - Ecc * Sin(F0))) ^ (Ecc / _
+            X1 = Tan(PI / 4 + T1) / ((1 + Ecc * Sin(2 * T1)) / (1 - Ecc * Sin(2 * T1))) ^ (Ecc / _
                  2)
             'equation 25-33 page 25-12
             Dim M As Double = Cos(F0) / Sqrt(1 - ecc2 * Sin(F0) * Sin(F0))
@@ -2913,11 +2912,11 @@ Public Class Geo
             'Formula 25_34 page 25-13
             If F > 0 Then
                 ' F > 0 takes the north branch; F = 0 goes to the south form.
-                X = Tan(PI / 4 - F / 2) / ((1 + Ecc * Sin(F)) / (1 - Ecc * Sin(F))) ^ (Ecc / _
+                X = Tan(PI / 4 - F / 2) / ((1 - Ecc * Sin(F)) / (1 + Ecc * Sin(F))) ^ (Ecc / _
                     2)
                 R = 2 * AsseA * s9829.k0 * X / (Sqrt((1 + Ecc) ^ (1 + Ecc) * (1 - Ecc) ^ (1 - _
                                                 Ecc)))
-                X1 = 180 - DeltaL
+                X1 = DeltaL
                 E = R * Sin(X1)
                 N = -R * Cos(X1)
 
@@ -2979,13 +2978,13 @@ Public Class Geo
                 s9829.C4 * Sin(8 * F1)
 
             If Est = E0 Then
-                L = 0
+                L = L0
             Else
                 If F > 0 Then
-                    L = L0 + Atan(E / (-N))
+                    L = L0 + Atan2(E, -N)
                 Else
 
-                    L = L0 + Atan(E / N)
+                    L = L0 + Atan2(E, N)
                 End If
             End If
 
@@ -3501,7 +3500,7 @@ Public Class Geo
             'equation 27-75 page 27-17
             Rv = Math.Sqrt(DeltaE * DeltaE + DeltaN * DeltaN)
             'equation 27-76 page 27-17
-            alfa = Math.Atan(DeltaE / DeltaN)
+            alfa = Math.Atan2(DeltaE, DeltaN)
             ' c and A are inverse series coefficients that depend on the azimuth alfa.
             c = -Ecc2 * Math.Cos(F0) * Math.Cos(F0) * Math.Cos(alfa) * Math.Cos(alfa) / (1 - Ecc2)
             A = 3 * Ecc2 * (1 - c) * Math.Sin(F0) * Math.Cos(F0) * Math.Cos(alfa) / (1 - Ecc2)
@@ -3974,6 +3973,7 @@ Public Class Geo
 
             FFN = ADEg.ToString
             If Len(FFN) = 1 Then FFN = "0" + FFN
+            If LL = -1 And ADEg = 0 Then FFN = "-" + FFN
 
             LLN = ADP.ToString
             If Len(LLN) = 1 Then LLN = "0" + LLN
