@@ -112,6 +112,7 @@ namespace Renvaren.Controls.KeyboardPro
                         KeyState = KeyStateFlags.None;
                         KeyboardProWrapper.DestroyIMWindow(s_Panel);
                         s_Panel = IntPtr.Zero;
+                        _Visible = false;
                     }
 				}
 
