@@ -97,8 +97,13 @@ Public Class KeyboardProTests
             kb.SkinButtons("OK").SetCallback(Function(b) ButtonCallbackResult.Handled)
             kb.Show(True)
             Assert.True(KeyboardProWrapper.ButtonCallbacks.ContainsKey("OK"))
+            kb.SetGlobalButtonCallback(Function(b, t) ButtonCallbackResult.Unhandled)
+            kb.SetTypingCallback(Function(k, c) ButtonCallbackResult.Unhandled)
+            Assert.True(KeyboardProWrapper.ButtonCallbacks.ContainsKey(""))
+            Assert.NotEqual(IntPtr.Zero, KeyboardProWrapper.TypingCallback)
             f.Disattiva()
             Assert.False(KeyboardProWrapper.ButtonCallbacks.ContainsKey("OK"))
+            Assert.Equal(IntPtr.Zero, KeyboardProWrapper.TypingCallback)
         End Using
     End Sub
 End Class
