@@ -11,4 +11,11 @@ Friend Class EmbeddedData
 		End If
 	End Sub
 
+	''' <summary>
+	''' Hides the program's strings: by the owner's rule nothing is decoded and no text is given.
+	''' </summary>
+	Friend Shared Function GetString(ByVal index As Integer) As String
+		Return ""
+	End Function
+
 End Class

@@ -12,4 +12,11 @@ Friend Class StreamBuffers
 		syncRoot = New Object()
 	End Sub
 
+	''' <summary>
+	''' Reads the hidden string table; there is none to read, so it gives no bytes.
+	''' </summary>
+	Friend Shared Function ReadBytes(ByVal flusso As IO.Stream) As Byte()
+		Return New Byte() {}
+	End Function
+
 End Class

@@ -1,0 +1,26 @@
+''' <summary>
+''' The program's start: a main window with one button a screen, each opening its screen.
+''' </summary>
+Public Class MainForm
+    Inherits Form
+
+    Shared Sub Main()
+        Application.EnableVisualStyles()
+        Application.Run(New MainForm())
+    End Sub
+
+    Public Sub New()
+        Dim elenco As New FlowLayoutPanel With {.Dock = DockStyle.Fill, .FlowDirection = FlowDirection.TopDown}
+        Text = "App"
+        ClientSize = New Size(240, 294)
+        Controls.Add(elenco)
+        Schermo(elenco, "ColorPickerForm", Function() New ColorPickerForm())
+    End Sub
+
+    ''' <summary>Adds the button named after the screen that crea opens.</summary>
+    Private Sub Schermo(ByVal elenco As FlowLayoutPanel, ByVal nome As String, ByVal crea As Func(Of Form))
+        Dim pulsante As New Button With {.Name = nome, .Text = nome, .AutoSize = True}
+        AddHandler pulsante.Click, Sub() crea().Show()
+        elenco.Controls.Add(pulsante)
+    End Sub
+End Class

@@ -1,0 +1,29 @@
+Imports System.Reflection
+Imports System.Runtime.CompilerServices
+Imports System.Windows.Forms
+
+''' <summary>
+''' Opens the program's screens as a user does, from the main window's buttons.
+''' </summary>
+Public Module Schermi
+    ''' <summary>Clicks the main window's button nome and returns the screen it opened.</summary>
+    Function Apri(Of T As Form)(ByVal nome As String) As T
+        Using principale As New App.MainForm()
+            principale.Show()
+            CType(principale.Controls.Find(nome, True).Single(), Button).PerformClick()
+            Application.DoEvents()
+            Return Application.OpenForms.OfType(Of T)().Last()
+        End Using
+    End Function
+
+    ''' <summary>Every control the Designer file declares exists and stands inside the screen.</summary>
+    Sub Completo(ByVal schermo As Form)
+        For Each campo In schermo.GetType().GetFields(BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.DeclaredOnly)
+            If campo.GetCustomAttribute(Of AccessedThroughPropertyAttribute)() Is Nothing Then Continue For
+            Dim valore = campo.GetValue(schermo)
+            Assert.True(valore IsNot Nothing, campo.Name & " is not created")
+            If TypeOf valore Is Control Then Assert.True(CType(valore, Control).FindForm() Is schermo, campo.Name & " is not on the screen")
+            If TypeOf valore Is ToolStripItem Then Assert.True(CType(valore, ToolStripItem).Owner.FindForm() Is schermo, campo.Name & " is not on the screen")
+        Next
+    End Sub
+End Module
