@@ -9,4 +9,20 @@ Public Class AppTests
             Assert.Equal(16, schermo.PanelColoriBase.Controls.Count)
         End Using
     End Sub
+
+    <Fact> Sub ConnectionSettings_ListsTheConnections()
+        Using schermo = Apri(Of App.ConnectionSettingsForm)("ConnectionSettingsForm")
+            Completo(schermo)
+        End Using
+        Dim connessioni = {"GPRS", "Wi-Fi", "USB"}.Select(Function(d) New Microsoft.Practices.Mobile.ConnectionMonitor.Implementations.ConnectionMonitorNativeHelper.CONNMONITOR_CONNECTION_DETAILED_STATUS With {.pszDescription = d}).ToList()
+        Using schermo As New App.ConnectionSettingsForm(connessioni)
+            Assert.Equal({"GPRS", "Wi-Fi", "USB"}, schermo.HiddenListBox.Items.Cast(Of String)())
+        End Using
+    End Sub
+
+    <Fact> Sub DataTransmission_Opens()
+        Using schermo = Apri(Of App.DataTransmissionForm)("DataTransmissionForm")
+            Completo(schermo)
+        End Using
+    End Sub
 End Class

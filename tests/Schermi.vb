@@ -8,7 +8,7 @@ Imports System.Windows.Forms
 Public Module Schermi
     ''' <summary>Clicks the main window's button nome and returns the screen it opened.</summary>
     Function Apri(Of T As Form)(ByVal nome As String) As T
-        Using principale As New App.MainForm()
+        Using principale As New App.MainWindow()
             principale.Show()
             CType(principale.Controls.Find(nome, True).Single(), Button).PerformClick()
             Application.DoEvents()

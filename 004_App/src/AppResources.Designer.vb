@@ -27,6 +27,17 @@ Friend Module AppResources
         End Get
     End Property
 
+    <Global.System.ComponentModel.EditorBrowsableAttribute(Global.System.ComponentModel.EditorBrowsableState.Advanced)>  _
+    Friend ReadOnly Property ResourceStore() As Global.System.Resources.ResourceManager
+        Get
+            If Object.ReferenceEquals(resourceMan, Nothing) Then
+                Dim temp As Global.System.Resources.ResourceManager = New Global.System.Resources.ResourceManager("My.Resources.Resources", GetType(AppResources).Assembly)
+                resourceMan = temp
+            End If
+            Return resourceMan
+        End Get
+    End Property
+
     '''<summary>
     '''  Overrides the current thread's CurrentUICulture property for all
     '''  resource lookups using this strongly typed resource class.

@@ -1,12 +1,12 @@
 ''' <summary>
 ''' The program's start: a main window with one button a screen, each opening its screen.
 ''' </summary>
-Public Class MainForm
+Public Class MainWindow
     Inherits Form
 
     Shared Sub Main()
         Application.EnableVisualStyles()
-        Application.Run(New MainForm())
+        Application.Run(New MainWindow())
     End Sub
 
     Public Sub New()
@@ -15,6 +15,9 @@ Public Class MainForm
         ClientSize = New Size(240, 294)
         Controls.Add(elenco)
         Schermo(elenco, "ColorPickerForm", Function() New ColorPickerForm())
+        ' The device's connection list is not read here: the screen gets an empty one.
+        Schermo(elenco, "ConnectionSettingsForm", Function() New ConnectionSettingsForm(New List(Of Microsoft.Practices.Mobile.ConnectionMonitor.Implementations.ConnectionMonitorNativeHelper.CONNMONITOR_CONNECTION_DETAILED_STATUS)()))
+        Schermo(elenco, "DataTransmissionForm", Function() New DataTransmissionForm())
     End Sub
 
     ''' <summary>Adds the button named after the screen that crea opens.</summary>
