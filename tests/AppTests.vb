@@ -25,4 +25,11 @@ Public Class AppTests
             Completo(schermo)
         End Using
     End Sub
+
+    <Fact> Sub Survey_Opens()
+        Using schermo = Apri(Of App.Layout.SurveyForm)("SurveyForm")
+            Completo(schermo)
+            Assert.Equal(5, schermo.TabControlPregeo.TabPages.Count)
+        End Using
+    End Sub
 End Class

@@ -18,6 +18,7 @@ Public Class MainWindow
         ' The device's connection list is not read here: the screen gets an empty one.
         Schermo(elenco, "ConnectionSettingsForm", Function() New ConnectionSettingsForm(New List(Of Microsoft.Practices.Mobile.ConnectionMonitor.Implementations.ConnectionMonitorNativeHelper.CONNMONITOR_CONNECTION_DETAILED_STATUS)()))
         Schermo(elenco, "DataTransmissionForm", Function() New DataTransmissionForm())
+        Schermo(elenco, "SurveyForm", Function() New Layout.SurveyForm())
     End Sub
 
     ''' <summary>Adds the button named after the screen that crea opens.</summary>
