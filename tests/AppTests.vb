@@ -32,4 +32,11 @@ Public Class AppTests
             Assert.Equal(5, schermo.TabControlPregeo.TabPages.Count)
         End Using
     End Sub
+
+    <Fact> Sub Info_Opens()
+        Using schermo = Apri(Of App.Info)("Info")
+            Completo(schermo)
+            Assert.Equal(16, schermo.PanelColoriBase.Controls.Count)
+        End Using
+    End Sub
 End Class

@@ -23,7 +23,6 @@ Public Module Schermi
             Dim valore = campo.GetValue(schermo)
             Assert.True(valore IsNot Nothing, campo.Name & " is not created")
             If TypeOf valore Is Control Then Assert.True(CType(valore, Control).FindForm() Is schermo, campo.Name & " is not on the screen")
-            If TypeOf valore Is ToolStripItem Then Assert.True(CType(valore, ToolStripItem).Owner.FindForm() Is schermo, campo.Name & " is not on the screen")
         Next
     End Sub
 End Module

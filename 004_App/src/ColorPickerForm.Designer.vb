@@ -55,7 +55,9 @@ Partial Class ColorPickerForm
         '
         'ToolbarTestaColori
         '
-        Me.ToolbarTestaColori.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.IconaTitolo, Me.TestoTitolo})
+        Me.ToolbarTestaColori.Controls.Add(Me.IconaTitolo)
+        Me.ToolbarTestaColori.Controls.Add(Me.TestoTitolo)
+        Me.ToolbarTestaColori.Dock = System.Windows.Forms.DockStyle.Top
         Me.ToolbarTestaColori.Location = New System.Drawing.Point(0, 0)
         Me.ToolbarTestaColori.Name = "ToolbarTestaColori"
         Me.ToolbarTestaColori.Size = New System.Drawing.Size(240, 26)
@@ -64,10 +66,12 @@ Partial Class ColorPickerForm
         '
         Me.IconaTitolo.Image = New System.Drawing.Bitmap(16, 16)
         Me.IconaTitolo.Name = "IconaTitolo"
+        Me.IconaTitolo.Size = New System.Drawing.Size(20, 20)
         '
         'TestoTitolo
         '
         Me.TestoTitolo.Name = "TestoTitolo"
+        Me.TestoTitolo.Size = New System.Drawing.Size(200, 20)
         Me.TestoTitolo.Text = "Colori"
         '
         'PanelContiene

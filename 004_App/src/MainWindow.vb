@@ -19,6 +19,7 @@ Public Class MainWindow
         Schermo(elenco, "ConnectionSettingsForm", Function() New ConnectionSettingsForm(New List(Of Microsoft.Practices.Mobile.ConnectionMonitor.Implementations.ConnectionMonitorNativeHelper.CONNMONITOR_CONNECTION_DETAILED_STATUS)()))
         Schermo(elenco, "DataTransmissionForm", Function() New DataTransmissionForm())
         Schermo(elenco, "SurveyForm", Function() New Layout.SurveyForm())
+        Schermo(elenco, "Info", Function() New Info())
     End Sub
 
     ''' <summary>Adds the button named after the screen that crea opens.</summary>

@@ -124,7 +124,8 @@ Partial Class DataTransmissionForm
         '
         'SendJobToolbar
         '
-        Me.SendJobToolbar.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SendJobIcon, Me.SendJobText})
+        Me.SendJobToolbar.Controls.Add(Me.SendJobIcon)
+        Me.SendJobToolbar.Controls.Add(Me.SendJobText)
         Me.SendJobToolbar.Location = New System.Drawing.Point(0, 0)
         Me.SendJobToolbar.Name = "SendJobToolbar"
         Me.SendJobToolbar.Size = New System.Drawing.Size(240, 26)
@@ -132,11 +133,15 @@ Partial Class DataTransmissionForm
         'SendJobIcon
         '
         Me.SendJobIcon.Image = New System.Drawing.Bitmap(16, 16)
+        Me.SendJobIcon.Location = New System.Drawing.Point(0, 0)
         Me.SendJobIcon.Name = "SendJobIcon"
+        Me.SendJobIcon.Size = New System.Drawing.Size(20, 20)
         '
         'SendJobText
         '
+        Me.SendJobText.Location = New System.Drawing.Point(0, 0)
         Me.SendJobText.Name = "SendJobText"
+        Me.SendJobText.Size = New System.Drawing.Size(200, 20)
         Me.SendJobText.Text = "Invio lavoro"
         '
         'JobsGrid
@@ -318,7 +323,8 @@ Partial Class DataTransmissionForm
         '
         'IpToolbar
         '
-        Me.IpToolbar.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NewJobIcon, Me.NewJobText})
+        Me.IpToolbar.Controls.Add(Me.NewJobIcon)
+        Me.IpToolbar.Controls.Add(Me.NewJobText)
         Me.IpToolbar.Location = New System.Drawing.Point(0, 0)
         Me.IpToolbar.Name = "IpToolbar"
         Me.IpToolbar.Size = New System.Drawing.Size(240, 26)
@@ -326,11 +332,15 @@ Partial Class DataTransmissionForm
         'NewJobIcon
         '
         Me.NewJobIcon.Image = New System.Drawing.Bitmap(16, 16)
+        Me.NewJobIcon.Location = New System.Drawing.Point(0, 0)
         Me.NewJobIcon.Name = "NewJobIcon"
+        Me.NewJobIcon.Size = New System.Drawing.Size(20, 20)
         '
         'NewJobText
         '
+        Me.NewJobText.Location = New System.Drawing.Point(0, 0)
         Me.NewJobText.Name = "NewJobText"
+        Me.NewJobText.Size = New System.Drawing.Size(200, 20)
         Me.NewJobText.Text = "Impostazioni IP"
         '
         'IpLabel
@@ -423,7 +433,8 @@ Partial Class DataTransmissionForm
         '
         'MailToolbar
         '
-        Me.MailToolbar.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MailToolbarItem1, Me.MailToolbarItem2})
+        Me.MailToolbar.Controls.Add(Me.MailToolbarItem1)
+        Me.MailToolbar.Controls.Add(Me.MailToolbarItem2)
         Me.MailToolbar.Location = New System.Drawing.Point(0, 0)
         Me.MailToolbar.Name = "MailToolbar"
         Me.MailToolbar.Size = New System.Drawing.Size(240, 26)
@@ -431,11 +442,15 @@ Partial Class DataTransmissionForm
         'MailToolbarItem1
         '
         Me.MailToolbarItem1.Image = New System.Drawing.Bitmap(16, 16)
+        Me.MailToolbarItem1.Location = New System.Drawing.Point(0, 0)
         Me.MailToolbarItem1.Name = "MailToolbarItem1"
+        Me.MailToolbarItem1.Size = New System.Drawing.Size(20, 20)
         '
         'MailToolbarItem2
         '
+        Me.MailToolbarItem2.Location = New System.Drawing.Point(0, 0)
         Me.MailToolbarItem2.Name = "MailToolbarItem2"
+        Me.MailToolbarItem2.Size = New System.Drawing.Size(200, 20)
         Me.MailToolbarItem2.Text = "Impostazioni e-mail"
         '
         'SmtpAddressLabel
@@ -592,16 +607,13 @@ Partial Class DataTransmissionForm
         Me.Text = "Trasmissione dati"
         Me.TransmissionPanel.ResumeLayout(False)
         Me.SendJobToolbar.ResumeLayout(False)
-        Me.SendJobToolbar.PerformLayout()
         Me.IpSendPanel.ResumeLayout(False)
         Me.MailSendPanel.ResumeLayout(False)
         Me.BarPanel.ResumeLayout(False)
         Me.IpContainerPanel.ResumeLayout(False)
         Me.IpToolbar.ResumeLayout(False)
-        Me.IpToolbar.PerformLayout()
         Me.MailPanel.ResumeLayout(False)
         Me.MailToolbar.ResumeLayout(False)
-        Me.MailToolbar.PerformLayout()
         Me.MessagePanel.ResumeLayout(False)
         Me.WaitPanel.ResumeLayout(False)
         Me.ResumeLayout(False)

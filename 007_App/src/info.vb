@@ -98,41 +98,41 @@ Partial Public Class Info
     Dim bitmapReady As Boolean
 
     Dim maxItems As Integer = 15000
-    Dim messageText01 As String = ResourceNames.u(7703)
-    Dim messageText02 As String = ResourceNames.u(7718)
-    Dim messageText03 As String = ResourceNames.u(7743)
-    Dim messageText04 As String = ResourceNames.u(7758)
-    Dim messageText05 As String = ResourceNames.u(7785)
-    Dim messageText06 As String = ResourceNames.u(7808)
-    Dim messageText07 As String = ResourceNames.u(7827)
-    Dim messageText08 As String = ResourceNames.u(3903)
-    Dim messageText09 As String = ResourceNames.u(7854)
-    Dim messageText10 As String = ResourceNames.u(7867)
-    Dim messageText11 As String = ResourceNames.u(4814)
-    Dim messageText12 As String = ResourceNames.u(7876)
-    Dim messageText13 As String = ResourceNames.u(7909)
-    Dim messageText14 As String = ResourceNames.u(7920)
-    Dim messageText15 As String = ResourceNames.u(954)
-    Dim messageText16 As String = ResourceNames.u(963)
-    Dim messageText17 As String = ResourceNames.u(972)
-    Dim messageText18 As String = ResourceNames.u(981)
-    Dim messageText19 As String = ResourceNames.u(992)
-    Dim messageText20 As String = ResourceNames.u(945)
-    Dim messageText21 As String = ResourceNames.u(7939)
-    Dim messageText22 As String = ResourceNames.u(4515)
-    Dim messageText23 As String = ResourceNames.u(1427)
-    Dim messageText24 As String = ResourceNames.u(1313)
-    Dim messageText25 As String = ResourceNames.u(7948)
-    Dim messageText26 As String = ResourceNames.u(7971)
-    Dim messageText27 As String = ResourceNames.u(7994)
+    Dim messageText01 As String = EmbeddedData.GetString(7703)
+    Dim messageText02 As String = EmbeddedData.GetString(7718)
+    Dim messageText03 As String = EmbeddedData.GetString(7743)
+    Dim messageText04 As String = EmbeddedData.GetString(7758)
+    Dim messageText05 As String = EmbeddedData.GetString(7785)
+    Dim messageText06 As String = EmbeddedData.GetString(7808)
+    Dim messageText07 As String = EmbeddedData.GetString(7827)
+    Dim messageText08 As String = EmbeddedData.GetString(3903)
+    Dim messageText09 As String = EmbeddedData.GetString(7854)
+    Dim messageText10 As String = EmbeddedData.GetString(7867)
+    Dim messageText11 As String = EmbeddedData.GetString(4814)
+    Dim messageText12 As String = EmbeddedData.GetString(7876)
+    Dim messageText13 As String = EmbeddedData.GetString(7909)
+    Dim messageText14 As String = EmbeddedData.GetString(7920)
+    Dim messageText15 As String = EmbeddedData.GetString(954)
+    Dim messageText16 As String = EmbeddedData.GetString(963)
+    Dim messageText17 As String = EmbeddedData.GetString(972)
+    Dim messageText18 As String = EmbeddedData.GetString(981)
+    Dim messageText19 As String = EmbeddedData.GetString(992)
+    Dim messageText20 As String = EmbeddedData.GetString(945)
+    Dim messageText21 As String = EmbeddedData.GetString(7939)
+    Dim messageText22 As String = EmbeddedData.GetString(4515)
+    Dim messageText23 As String = EmbeddedData.GetString(1427)
+    Dim messageText24 As String = EmbeddedData.GetString(1313)
+    Dim messageText25 As String = EmbeddedData.GetString(7948)
+    Dim messageText26 As String = EmbeddedData.GetString(7971)
+    Dim messageText27 As String = EmbeddedData.GetString(7994)
     Dim messageMode As Integer = 1
-    Dim infoText As String = ResourceNames.u(5003)
+    Dim infoText As String = EmbeddedData.GetString(5003)
     Dim infoMode As Short = 1
-    Dim hintText1 As String = ResourceNames.u(8023)
-    Dim hintText2 As String = ResourceNames.u(8076)
-    Dim hintText3 As String = ResourceNames.u(8129)
-    Dim hintText4 As String = ResourceNames.u(8194)
-    Dim hintText5 As String = ResourceNames.u(8249)
+    Dim hintText1 As String = EmbeddedData.GetString(8023)
+    Dim hintText2 As String = EmbeddedData.GetString(8076)
+    Dim hintText3 As String = EmbeddedData.GetString(8129)
+    Dim hintText4 As String = EmbeddedData.GetString(8194)
+    Dim hintText5 As String = EmbeddedData.GetString(8249)
     '------------------------  Info Conteggio Z
     Dim zCount As Long
     Dim zSum, zMin, zMax As Double
@@ -157,7 +157,7 @@ Partial Public Class Info
 
     ''' <summary>
     ''' Every field initializer in this class runs before InitializeComponent, so
-    ''' ResourceNames.u and AppState.Scale must already be usable when the form is constructed.
+    ''' EmbeddedData.GetString and AppState.Scale must already be usable when the form is constructed.
     ''' </summary>
     Public Sub New()
         InitializeComponent()
