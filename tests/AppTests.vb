@@ -39,4 +39,17 @@ Public Class AppTests
             Assert.Equal(16, schermo.PanelColoriBase.Controls.Count)
         End Using
     End Sub
+
+    <Fact> Sub Simulation_Opens()
+        Using schermo = Apri(Of App.SimulationForm)("SimulationForm")
+            Completo(schermo)
+        End Using
+    End Sub
+
+    <Fact> Sub TextInput_KeysInQwertyRows()
+        Using schermo = Apri(Of App.TextInputForm)("TextInputForm")
+            Completo(schermo)
+            Assert.Equal("QWERTYUIOP", String.Concat(schermo.KeysPanel.Controls.OfType(Of Renvaren.Controls.CommonControls.ToolbarControl)().Where(Function(t) t.Top = 0).OrderBy(Function(t) t.Left).Select(Function(t) t.Controls(0).Text)))
+        End Using
+    End Sub
 End Class

@@ -20,6 +20,8 @@ Public Class MainWindow
         Schermo(elenco, "DataTransmissionForm", Function() New DataTransmissionForm())
         Schermo(elenco, "SurveyForm", Function() New Layout.SurveyForm())
         Schermo(elenco, "Info", Function() New Info())
+        Schermo(elenco, "SimulationForm", Function() New SimulationForm())
+        Schermo(elenco, "TextInputForm", Function() New TextInputForm())
     End Sub
 
     ''' <summary>Adds the button named after the screen that crea opens.</summary>
