@@ -25,4 +25,16 @@ Public Module Schermi
             If TypeOf valore Is Control Then Assert.True(CType(valore, Control).FindForm() Is schermo, campo.Name & " is not on the screen")
         Next
     End Sub
+
+    ''' <summary>Clicks a control at a point, as the mouse does.</summary>
+    Sub Clicca(ByVal controllo As Control, ByVal punto As Drawing.Point)
+        Dim metodi = BindingFlags.Instance Or BindingFlags.NonPublic
+        GetType(Control).GetMethod("OnMouseDown", metodi).Invoke(controllo, {New MouseEventArgs(MouseButtons.Left, 1, punto.X, punto.Y, 0)})
+        GetType(Control).GetMethod("OnClick", metodi).Invoke(controllo, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>Clicks the screen's button nome.</summary>
+    Sub Premi(ByVal schermo As Form, ByVal nome As String)
+        CType(schermo.Controls.Find(nome, True).Single(), Button).PerformClick()
+    End Sub
 End Module

@@ -22,6 +22,7 @@ Public Class MainWindow
         Schermo(elenco, "Info", Function() New Info())
         Schermo(elenco, "SimulationForm", Function() New SimulationForm())
         Schermo(elenco, "TextInputForm", Function() New TextInputForm())
+        Schermo(elenco, "PhotoSelectionForm", Function() New PhotoSelection.PhotoSelectionForm())
     End Sub
 
     ''' <summary>Adds the button named after the screen that crea opens.</summary>

@@ -62,4 +62,128 @@ Public Class PhotoSelectionForm
       AddHandler ImageButtonAssociaFoto.Click, AddressOf ImageButtonAssociaFoto_Click
    End Sub
 
+   ''' <summary>
+   ''' Fills the grid, three to a row, and ListBoxNomiFoto with the .jpg files of percorsofoto.
+   ''' </summary>
+   Private Sub AggiornaFoto()
+      RilasciaFoto()
+      ListBoxNomiFoto.Items.Clear()
+      SmartGridFoto.ClearRows()
+      Dim riga As New List(Of Object)
+      For Each file In IO.Directory.GetFiles(percorsofoto, "*.jpg")
+         ListBoxNomiFoto.Items.Add(IO.Path.GetFileName(file))
+         ' A copy of the picture, so the file stays free to be deleted.
+         Using flusso = IO.File.OpenRead(file), originale = Image.FromStream(flusso)
+            riga.Add(New Bitmap(originale))
+         End Using
+         If riga.Count = 3 Then
+            SmartGridFoto.AddRow(riga.ToArray())
+            riga.Clear()
+         End If
+      Next
+      If riga.Count > 0 Then SmartGridFoto.AddRow(riga.ToArray())
+   End Sub
+
+   ''' <summary>
+   ''' Releases the pictures loaded into the grid.
+   ''' </summary>
+   Private Sub RilasciaFoto()
+      PictureBoxImmagine.Image = Nothing
+      For Each riga In SmartGridFoto.Rows
+         For Each c In riga
+            If TypeOf c.Value Is Image Then CType(c.Value, Image).Dispose()
+         Next
+      Next
+   End Sub
+
+   Private Sub PhotoSelectionForm_Load(ByVal sender As Object, ByVal e As EventArgs)
+      ' The photos are the .jpg files of the Images folder beside the program.
+      percorsofoto = IO.Path.Combine(IO.Path.GetDirectoryName(Reflection.Assembly.GetExecutingAssembly().Location), "Images")
+      IO.Directory.CreateDirectory(percorsofoto)
+      AggiornaFoto()
+   End Sub
+
+   Private Sub PhotoSelectionForm_Activated(ByVal sender As Object, ByVal e As EventArgs)
+      ' Load has already filled the grid; activating the form adds nothing to it.
+   End Sub
+
+   Private Sub PhotoSelectionForm_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+      RilasciaFoto()
+   End Sub
+
+   Private Sub SmartGridFoto_CellClick(ByVal sender As Object, ByVal cellaCliccata As Renvaren.Controls.SmartGrid.Cell)
+      If cellaCliccata.Value Is Nothing Then Return
+      cella = cellaCliccata
+      indice = cella.Row * 3 + cella.Column
+   End Sub
+
+   Private Sub SmartGridFoto_Click(ByVal sender As Object, ByVal e As EventArgs)
+      ' SmartGridFoto_CellClick has already chosen the photo under the pointer.
+   End Sub
+
+   Private Sub ImageButtonAssociaFoto_Click(ByVal sender As Object, ByVal e As EventArgs)
+      If cella Is Nothing Then Return
+      Dim nome = ListBoxNomiFoto.Items(indice)
+      If Not ListBoxFotoSelezionate.Items.Contains(nome) Then ListBoxFotoSelezionate.Items.Add(nome)
+   End Sub
+
+   Private Sub ListBoxFotoSelezionate_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs)
+      If ListBoxFotoSelezionate.SelectedIndex < 0 Then Return
+      Dim scelta = ListBoxNomiFoto.Items.IndexOf(ListBoxFotoSelezionate.SelectedItem)
+      If scelta < 0 Then Return
+      indice = scelta
+      cella = SmartGridFoto.Rows(indice \ 3)(indice Mod 3)
+   End Sub
+
+   Private Sub ImageButtonEliminaUno_Click(ByVal sender As Object, ByVal e As EventArgs)
+      If ListBoxFotoSelezionate.SelectedIndex >= 0 Then ListBoxFotoSelezionate.Items.RemoveAt(ListBoxFotoSelezionate.SelectedIndex)
+   End Sub
+
+   Private Sub ImageButtonElimina_Click(ByVal sender As Object, ByVal e As EventArgs)
+      If MessageBox.Show(Allarme_fotografie_elimina, Allarme_fotografie_titolo_elimina, MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = DialogResult.Yes Then
+         ListBoxFotoSelezionate.Items.Clear()
+      End If
+   End Sub
+
+   Private Sub ImageButtonVediFoto_Click(ByVal sender As Object, ByVal e As EventArgs)
+      If cella Is Nothing Then Return
+      PictureBoxImmagine.Image = CType(cella.Value, Image)
+      PanelImmagine.Visible = True
+      PanelImmagine.BringToFront()
+   End Sub
+
+   Private Sub ImageButtonEsceImmagine_Click(ByVal sender As Object, ByVal e As EventArgs)
+      PanelImmagine.Visible = False
+   End Sub
+
+   Private Sub ImageButtonCancellaUnaFoto_Click(ByVal sender As Object, ByVal e As EventArgs)
+      If cella Is Nothing Then Return
+      If MessageBox.Show(Allarme_fotografie_elimina_una, Allarme_fotografie_titolo_elimina_una, MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = DialogResult.Yes Then
+         IO.File.Delete(IO.Path.Combine(percorsofoto, ListBoxNomiFoto.Items(indice).ToString()))
+         cella = Nothing
+         AggiornaFoto()
+      End If
+   End Sub
+
+   Private Sub ImageButtonCancellaTutteFoto_Click(ByVal sender As Object, ByVal e As EventArgs)
+      If MessageBox.Show(Allarme_fotografie_cancella_tutte, Allarme_fotografie_titolo_all_delete, MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = DialogResult.Yes Then
+         For Each file In IO.Directory.GetFiles(percorsofoto, "*.jpg")
+            IO.File.Delete(file)
+         Next
+         cella = Nothing
+         AggiornaFoto()
+      End If
+   End Sub
+
+   Private Sub ImageButtonConfermaSelezioneFotografie_Click(ByVal sender As Object, ByVal e As EventArgs)
+      elenco_file_da_selezione = ListBoxFotoSelezionate.Items.Cast(Of String)().ToArray()
+      DialogResult = DialogResult.OK
+      Close()
+   End Sub
+
+   Private Sub ImageButtonEsceSelezioneFotografie_Click(ByVal sender As Object, ByVal e As EventArgs)
+      DialogResult = DialogResult.Cancel
+      Close()
+   End Sub
+
 End Class
