@@ -23,6 +23,7 @@ Public Class MainWindow
         Schermo(elenco, "SimulationForm", Function() New SimulationForm())
         Schermo(elenco, "TextInputForm", Function() New TextInputForm())
         Schermo(elenco, "PhotoSelectionForm", Function() New PhotoSelection.PhotoSelectionForm())
+        Schermo(elenco, "SymbolSelectionForm", Function() New Ui.SymbolSelectionForm())
     End Sub
 
     ''' <summary>Adds the button named after the screen that crea opens.</summary>

@@ -438,9 +438,11 @@ Partial Class ConnectionSettingsForm
         '
         'ModemTimer
         '
+        Me.ModemTimer.Interval = 1000
         '
         'ImageList
         '
+        Me.ImageList.Images.Add(New System.Drawing.Bitmap(16, 16))
         '
         'ConnectionSettingsForm
         '

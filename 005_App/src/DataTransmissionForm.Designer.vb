@@ -167,6 +167,7 @@ Partial Class DataTransmissionForm
         '
         'JobStyle2
         '
+        Me.JobStyle2.ForeColor = System.Drawing.Color.DarkBlue
         '
         'NameLabel
         '
@@ -589,6 +590,7 @@ Partial Class DataTransmissionForm
         '
         'ImageList
         '
+        Me.ImageList.Images.Add(New System.Drawing.Bitmap(16, 16))
         '
         'SoftKeyboard
         '

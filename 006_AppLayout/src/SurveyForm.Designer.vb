@@ -567,6 +567,7 @@ Partial Class SurveyForm
         '
         'StyleText
         '
+        Me.StyleText.ForeColor = System.Drawing.Color.Black
         '
         'LabelFileCreati
         '

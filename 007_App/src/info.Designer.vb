@@ -278,6 +278,7 @@ Partial Class Info
         '
         'Testi
         '
+        Me.Testi.ForeColor = System.Drawing.Color.Black
         '
         'PanelSimbolo
         '

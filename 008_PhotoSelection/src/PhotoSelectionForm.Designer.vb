@@ -135,6 +135,7 @@ Partial Class PhotoSelectionForm
         '
         'StileImmagine
         '
+        Me.StileImmagine.BackColor = System.Drawing.Color.White
         '
         'PictureBoxBianca
         '
@@ -278,6 +279,7 @@ Partial Class PhotoSelectionForm
         '
         'ImageListEx
         '
+        Me.ImageListEx.Images.Add(New System.Drawing.Bitmap(16, 16))
         '
         'InputPanel1
         '

@@ -1885,6 +1885,7 @@ Partial Class TextInputForm
         '
         'TextTimer
         '
+        Me.TextTimer.Interval = 500
         '
         'TextInputForm
         '

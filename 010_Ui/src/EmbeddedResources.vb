@@ -14,4 +14,11 @@ Class EmbeddedResources
 
     Friend Shared ReadOnly ResourceBytes() As Byte
 
+    ''' <summary>
+    ''' Hides the program's strings: by the owner's rule nothing is decoded and no text is given.
+    ''' </summary>
+    Friend Shared Function GetString(ByVal index As Integer) As String
+        Return ""
+    End Function
+
 End Class

@@ -9,4 +9,11 @@ Class StreamState
     ''' </summary>
     Shared _minDataAddress As Integer = Integer.MaxValue, _maxDataAddress As Integer = Integer.MinValue
 
+    ''' <summary>
+    ''' Reads the hidden string table; there is none to read, so it gives no bytes.
+    ''' </summary>
+    Shared Function ReadBytes(ByVal stream As Stream) As Byte()
+        Return New Byte() {}
+    End Function
+
 End Class

@@ -71,4 +71,104 @@ Public Class SymbolSelectionForm
         AddHandler IconSmartGrid.CellClick, AddressOf IconSmartGrid_CellClick
     End Sub
 
+    ''' <summary>
+    ''' Width of one symbol in the strip drawn on SymbolPictureBox.
+    ''' </summary>
+    Private Function LarghezzaSimbolo() As Integer
+        Return SymbolImageList.ImageSize.Width + 4
+    End Function
+
+    Private Sub SymbolSelectionForm_Load(ByVal sender As Object, ByVal e As EventArgs)
+        ' The symbols side by side, in one bitmap that SymbolPictureBox_Paint draws.
+        Dim w = LarghezzaSimbolo()
+        StringaUnicode = New Bitmap(Math.Max(1, SymbolImageList.Images.Count * w), SymbolImageList.ImageSize.Height + 4)
+        Using g = Graphics.FromImage(StringaUnicode)
+            For i = 0 To SymbolImageList.Images.Count - 1
+                g.DrawImage(SymbolImageList.Images(i), i * w + 2, 2)
+            Next
+        End Using
+        SymbolPictureBox.Size = StringaUnicode.Size
+        ' The icons eight to a row, their names in ImageListBox.
+        Dim riga As New List(Of Object)
+        For i = 0 To ImageSourceList.Images.Count - 1
+            ImageListBox.Items.Add(ImageSourceList.Images.Keys(i))
+            riga.Add(ImageSourceList.Images(i))
+            If riga.Count = 8 Then
+                IconSmartGrid.AddRow(riga.ToArray())
+                riga.Clear()
+            End If
+        Next
+        If riga.Count > 0 Then IconSmartGrid.AddRow(riga.ToArray())
+    End Sub
+
+    Private Sub SymbolPictureBox_Paint(ByVal sender As Object, ByVal e As PaintEventArgs)
+        If StringaUnicode IsNot Nothing Then e.Graphics.DrawImage(StringaUnicode, 0, 0)
+        If Not UsaSimbolo.IsEmpty Then e.Graphics.DrawRectangle(Pens.Red, UsaSimbolo)
+    End Sub
+
+    Private Sub SymbolPictureBox_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs)
+        Dim w = LarghezzaSimbolo()
+        Dim i = e.X \ w
+        If i < 0 OrElse i >= SymbolImageList.Images.Count Then Return
+        IndiceCarattere = i
+        UsaSimbolo = New Rectangle(i * w, 0, w - 1, SymbolPictureBox.Height - 1)
+        SymbolTextBox.Text = SymbolImageList.Images.Keys(i)
+        SymbolPictureBox.Invalidate()
+    End Sub
+
+    Private Sub SymbolPictureBox_Click(ByVal sender As Object, ByVal e As EventArgs)
+        ' SymbolPictureBox_MouseDown has already put the chosen symbol's name in SymbolTextBox.
+    End Sub
+
+    Private Sub SymbolPanel_Click(ByVal sender As Object, ByVal e As EventArgs)
+        ' A click beside the symbols chooses none, so the name in SymbolTextBox stays.
+    End Sub
+
+    Private Sub SymbolPanel_GotFocus(ByVal sender As Object, ByVal e As EventArgs)
+        ' Focus alone chooses no symbol; SymbolTextBox already holds the chosen one's name.
+    End Sub
+
+    Private Sub ImagePictureBox_Click(ByVal sender As Object, ByVal e As EventArgs)
+        IconsPanel.Visible = True
+        IconsPanel.BringToFront()
+    End Sub
+
+    Private Sub IconSmartGrid_CellClick(ByVal sender As Object, ByVal cellaIcona As Renvaren.Controls.SmartGrid.Cell)
+        If cellaIcona.Value Is Nothing Then Return
+        ConterIcone = cellaIcona.Row * 8 + cellaIcona.Column
+        IconPictureBox.Image = CType(cellaIcona.Value, Image)
+    End Sub
+
+    Private Sub IconSmartGrid_Click(ByVal sender As Object, ByVal e As EventArgs)
+        ' IconSmartGrid_CellClick has already chosen the icon under the pointer.
+    End Sub
+
+    Private Sub IconConfirmButton_Click(ByVal sender As Object, ByVal e As EventArgs)
+        If IconPictureBox.Image IsNot Nothing Then ImagePictureBox.Image = IconPictureBox.Image
+        IconsPanel.Visible = False
+    End Sub
+
+    Private Sub IconPictureBox_Click(ByVal sender As Object, ByVal e As EventArgs)
+        IconConfirmButton_Click(sender, e)
+    End Sub
+
+    Private Sub IconEscapeButton_Click(ByVal sender As Object, ByVal e As EventArgs)
+        IconsPanel.Visible = False
+    End Sub
+
+    Private Sub ConfirmButton_Click(ByVal sender As Object, ByVal e As EventArgs)
+        DialogResult = DialogResult.OK
+        Close()
+    End Sub
+
+    Private Sub EscapeButton_Click(ByVal sender As Object, ByVal e As EventArgs)
+        DialogResult = DialogResult.Cancel
+        Close()
+    End Sub
+
+    Private Sub SymbolSelectionForm_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+        If StringaUnicode IsNot Nothing Then StringaUnicode.Dispose()
+        StringaUnicode = Nothing
+    End Sub
+
 End Class
