@@ -148,6 +148,16 @@ Public Class GeoTests
         Near(679245.7335, 596562.7839, es, n)
         Assert.True(Geo.HOblique_MercatorVA_From_Cartesian_To_Geographic(ev, e, R(115), az, gam, 0, 0, n, es, f, l, s))
         Back(lat, lon, f, l)
+        ' With an azimuth of 90° a point east of the centre comes back on its own side.
+        Dim f0 = R(46 + 57 / 60 + 8.66 / 3600), l0 = R(7 + 26 / 60 + 22.5 / 3600)
+        Assert.True(Geo.GetHOblique_Mercator(Bessel, FlBessel, f0, l0, b, e, R(90), 1, s))
+        Assert.True(Geo.HOblique_MercatorVB_From_Geographic_To_Cartesian(Bessel, e, l0, R(90), R(90), 600000, 200000, R(47.3769), R(8.5417), n, es, s))
+        Near(683220.7548, 247772.8486, es, n)
+        Assert.True(Geo.HOblique_MercatorVB_From_Cartesian_To_Geographic(Bessel, e, l0, R(90), R(90), 600000, 200000, n, es, f, l, s))
+        Back(47.3769, 8.5417, f, l)
+        Assert.True(Geo.HOblique_MercatorVA_From_Geographic_To_Cartesian(Bessel, e, l0, R(90), R(90), 600000, 200000, R(47.3769), R(8.5417), n, es, s))
+        Assert.True(Geo.HOblique_MercatorVA_From_Cartesian_To_Geographic(Bessel, e, l0, R(90), R(90), 600000, 200000, n, es, f, l, s))
+        Back(47.3769, 8.5417, f, l)
     End Sub
 
     <Fact> Sub LabordeObliqueMercator()
@@ -189,6 +199,11 @@ Public Class GeoTests
         Near(3962799.451, 2999718.8532, es, n)
         Assert.True(Geo.LambertAEA_From_Cartesian_To_Geographic(A, e, R(52), R(10), 4321000, 3210000, n, es, f, l, s))
         Back(50, 5, f, l)
+        ' More than 90° of longitude east of the origin.
+        Assert.True(Geo.LambertAEA_From_Geographic_To_Cartesian(A, e, R(52), R(10), 4321000, 3210000, R(70), R(120), n, es, s))
+        Near(6574098.7157, 7899976.4332, es, n)
+        Assert.True(Geo.LambertAEA_From_Cartesian_To_Geographic(A, e, R(52), R(10), 4321000, 3210000, n, es, f, l, s))
+        Back(70, 120, f, l)
     End Sub
 
     <Fact> Sub PolarStereographic_NorthAndSouth()
@@ -214,6 +229,12 @@ Public Class GeoTests
         f = R(-75)
         Assert.True(Geo.PolarStereographicVB_From_Cartesian_To_Geographic(A, e, R(-71), R(70), 6000000, 6000000, n, es, f, l, s))
         Back(-75, -130 + 360, f, l)
+        ' The meridian opposite the origin's, across the pole.
+        Assert.True(Geo.PolarStereographicVB_From_Geographic_To_Cartesian(A, e, R(-71), R(70), 6000000, 6000000, R(-60), R(-110), n, es, s))
+        Near(6000000, 2666865.9724, es, n)
+        f = R(-60)
+        Assert.True(Geo.PolarStereographicVB_From_Cartesian_To_Geographic(A, e, R(-71), R(70), 6000000, 6000000, n, es, f, l, s))
+        Back(-60, -110, f, Math.IEEERemainder(l, 2 * Math.PI))
     End Sub
 
     <Fact> Sub AlbersEqualArea()
@@ -276,6 +297,10 @@ Public Class GeoTests
         Near(642617.5281, 205442.8139, es, n)
         Assert.True(Geo.RosenmundObliqueMercator_From_Cartesian_To_Geographic(Bessel, e, l0, R(90), R(90), 600000, 200000, n, es, f, l, s))
         Back(47, 8, f, l)
+        ' The scale factor at the origin scales the sphere.
+        Assert.True(Geo.GetRosenmundObliqueMercator(Bessel, FlBessel, f0, l0, b, e, R(90), 0.9999, s))
+        Assert.True(Geo.RosenmundObliqueMercator_From_Geographic_To_Cartesian(Bessel, e, l0, R(90), R(90), 600000, 200000, R(46.2044), R(6.1432), n, es, s))
+        Near(499966.5406, 117692.0923, es, n)
     End Sub
 
     <Fact> Sub Sexagesimal_Hemispheres_AndSmallNegativeAngle()

@@ -33,11 +33,22 @@ Public Class GridsTests
         ' The Stereo 70 shift (119.7358, 31.8051 with its tiny scale and rotation) comes first.
         Assert.InRange(est, 269.7358 * 1.001 - 0.001, 269.7358 * 1.001 + 0.001)
         Assert.InRange(nord, 181.8051 * 1.002 - 0.001, 181.8051 * 1.002 + 0.001)
-        ' Within one cell of the edge.
+        ' The edge test takes the shifted point: (50, 250) lies inside once shifted, (350, 150)
+        ' within one cell of the east edge (the block would wrap to the next row).
         est = 50 : nord = 250
+        Assert.True(Grids.InterpolazioneCubicaEstNord(est, nord))
+        Assert.InRange(est, 169.7361 * 1.001 - 0.001, 169.7361 * 1.001 + 0.001)
+        est = 350 : nord = 150
         Assert.False(Grids.InterpolazioneCubicaEstNord(est, nord))
         ' The 4×4 block around the shifted (250, 250) reaches node (4, 4).
         est = 250 : nord = 250
+        Assert.False(Grids.InterpolazioneCubicaEstNord(est, nord))
+        ' Stereo 30 shifts about 32 km west: (60000, 10000) lands inside, (20000, 20000) outside.
+        f = Scrivi("stereo30.grd.bin", Function(r, c) {0.1 * c, 0.2 * r}, 0, 0, 10000)
+        Assert.True(Grids.LeggeTestaBinarioEstNord(f))
+        est = 60000 : nord = 10000
+        Assert.True(Grids.InterpolazioneCubicaEstNord(est, nord))
+        est = 20000 : nord = 20000
         Assert.False(Grids.InterpolazioneCubicaEstNord(est, nord))
     End Sub
 

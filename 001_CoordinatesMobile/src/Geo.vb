@@ -1965,7 +1965,7 @@ Public Class Geo
 
             ' Conformal-to-geodetic series with the coefficients from GetHOblique_Mercator.
             Fl = chi + Sin(2 * chi) * s9815.C1 + Sin(4 * chi) * s9815.C2 + Sin(6 * chi) * s9815.C3 + Sin(8 * chi) * s9815.C4
-            Ll = lb - Atan((Sv * Cos(g0) - SinV * Sin(g0)) / Cos(Bv * uu / Avo)) / Bv
+            Ll = lb - Atan2(Sv * Cos(g0) - SinV * Sin(g0), Cos(Bv * uu / Avo)) / Bv
 
             Return True
         Catch ex As Exception
@@ -2006,7 +2006,7 @@ Public Class Geo
             Dim vv As Double = Avo * Log((1 - Uv) / (1 + Uv)) / (2 * Bv)
             g1 = Sv * Cos(g0)
             g2 = SinV * Sin(g0)
-            uu = Avo * Atan((g1 + g2) / Cos(Bv * (Ll - lb))) / Bv
+            uu = Avo * Atan2(g1 + g2, Cos(Bv * (Ll - lb))) / Bv
 
             Est = vv * Cos(ARS) + uu * Sin(ARS) + E0
             Nord = uu * Cos(ARS) - vv * Sin(ARS) + N0
@@ -2053,7 +2053,7 @@ Public Class Geo
             chi = PI / 2 - 2 * Atan(Tt)
 
             Fl = chi + Sin(2 * chi) * s9815.C1 + Sin(4 * chi) * s9815.C2 + Sin(6 * chi) * s9815.C3 + Sin(8 * chi) * s9815.C4
-            Ll = lb - Atan((Sv * Cos(g0) - SinV * Sin(g0)) / Cos(Bv * uu / Avo)) / Bv
+            Ll = lb - Atan2(Sv * Cos(g0) - SinV * Sin(g0), Cos(Bv * uu / Avo)) / Bv
 
             Return True
         Catch ex As Exception
@@ -2818,7 +2818,7 @@ Public Class Geo
             F = b1 + s9820.C1 * Sin(2 * b1) + s9820.C2 * Sin(4 * b1) _
                 + s9820.C3 * Sin(6 * b1)
             'longitude
-            L = L0 + Atan(DeltaE * Sin(C1) / (s9820.D * Rho * Cos(s9820.b0) * Cos(C1) - s9820.D * s9820.D * DeltaN * Sin(s9820.b0) * Sin(C1)))
+            L = L0 + Atan2(DeltaE * Sin(C1), s9820.D * Rho * Cos(s9820.b0) * Cos(C1) - s9820.D * s9820.D * DeltaN * Sin(s9820.b0) * Sin(C1))
 
             Return True
         Catch ex As Exception
@@ -2977,15 +2977,11 @@ Public Class Geo
             F = F1 + s9829.C1 * Sin(2 * F1) + s9829.C2 * Sin(4 * F1) + s9829.C3 * Sin(6 * F1) + _
                 s9829.C4 * Sin(8 * F1)
 
-            If Est = E0 Then
-                L = L0
+            If F > 0 Then
+                L = L0 + Atan2(E, -N)
             Else
-                If F > 0 Then
-                    L = L0 + Atan2(E, -N)
-                Else
 
-                    L = L0 + Atan2(E, N)
-                End If
+                L = L0 + Atan2(E, N)
             End If
 
 
@@ -3689,8 +3685,8 @@ Public Class Geo
 
             COSf04 = Math.Cos(F0) ^ 4
             Dim SinF0 As Double = Math.Sin(F0)
-            ' Gaussian sphere radius at F0.
-            Data9815.R = AsseA * Math.Sqrt(1 - ecc2) / (1 - ecc2 * SinF0 * SinF0)
+            ' Gaussian sphere radius at F0, scaled by k0.
+            Data9815.R = k0 * AsseA * Math.Sqrt(1 - ecc2) / (1 - ecc2 * SinF0 * SinF0)
             ' alfa scales longitude onto the sphere.
             Data9815.alfa = Sqrt(1 + ecc2 / (1 - ecc2) * COSf04)
             Data9815.b0 = Asin(SinF0 / Data9815.alfa)
