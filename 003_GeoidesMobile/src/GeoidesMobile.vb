@@ -113,6 +113,9 @@ Public Class GeoidesMobile
                     YE = LatMin + (NumRiga + 1) * Dlat
                     YEE = LatMin + (NumRiga + 2) * Dlat
                 End If
+                ' Row NumRiga + 1 lies south of the cell when rows run from LatMax, north otherwise.
+                Dim YSopra() As Double = If(Rovescio, New Double() {YO, YC}, New Double() {YE, YEE})
+                Dim YSotto() As Double = If(Rovescio, New Double() {YE, YEE}, New Double() {YO, YC})
                 Dim File As System.IO.BinaryReader
                 Try
                     Dim GeoFS As System.IO.FileStream = New System.IO.FileStream(FileNew, System.IO.FileMode.Open)
@@ -198,8 +201,8 @@ Public Class GeoidesMobile
                         If ElaborazioneXO = True Then
                             Posizione = RigaSopra * QuadroX + ColSinistra - 1
                             ContaPosizione += 1
-                            ValoriLat(ContaPosizione - 1, 0) = YO
-                            ValoriLat(ContaPosizione - 1, 1) = YC
+                            ValoriLat(ContaPosizione - 1, 0) = YSopra(0)
+                            ValoriLat(ContaPosizione - 1, 1) = YSopra(1)
                             ValoriLon(ContaPosizione - 1, 0) = XO
                             ValoriLon(ContaPosizione - 1, 1) = XC
 
@@ -215,8 +218,8 @@ Public Class GeoidesMobile
                         End If
                         Posizione = RigaSopra * QuadroX + NumCol - 1
                         ContaPosizione += 1
-                        ValoriLat(ContaPosizione - 1, 0) = YO
-                        ValoriLat(ContaPosizione - 1, 1) = YC
+                        ValoriLat(ContaPosizione - 1, 0) = YSopra(0)
+                        ValoriLat(ContaPosizione - 1, 1) = YSopra(1)
                         ValoriLon(ContaPosizione - 1, 0) = XC
                         ValoriLon(ContaPosizione - 1, 1) = XE
 
@@ -232,8 +235,8 @@ Public Class GeoidesMobile
                         If ElaborazioneXEE = True Then
                             Posizione = RigaSopra * QuadroX + ColDestra - 1
                             ContaPosizione += 1
-                            ValoriLat(ContaPosizione - 1, 0) = YO
-                            ValoriLat(ContaPosizione - 1, 1) = YC
+                            ValoriLat(ContaPosizione - 1, 0) = YSopra(0)
+                            ValoriLat(ContaPosizione - 1, 1) = YSopra(1)
                             ValoriLon(ContaPosizione - 1, 0) = XE
                             ValoriLon(ContaPosizione - 1, 1) = XEE
 
@@ -258,8 +261,8 @@ Public Class GeoidesMobile
                         If ElaborazioneXO = True Then
                             Posizione = RigaSotto * QuadroX + ColSinistra - 1
                             ContaPosizione += 1
-                            ValoriLat(ContaPosizione - 1, 0) = YE
-                            ValoriLat(ContaPosizione - 1, 1) = YEE
+                            ValoriLat(ContaPosizione - 1, 0) = YSotto(0)
+                            ValoriLat(ContaPosizione - 1, 1) = YSotto(1)
                             ValoriLon(ContaPosizione - 1, 0) = XO
                             ValoriLon(ContaPosizione - 1, 1) = XC
 
@@ -275,8 +278,8 @@ Public Class GeoidesMobile
                         End If
                         Posizione = RigaSotto * QuadroX + NumCol - 1
                         ContaPosizione += 1
-                        ValoriLat(ContaPosizione - 1, 0) = YE
-                        ValoriLat(ContaPosizione - 1, 1) = YEE
+                        ValoriLat(ContaPosizione - 1, 0) = YSotto(0)
+                        ValoriLat(ContaPosizione - 1, 1) = YSotto(1)
                         ValoriLon(ContaPosizione - 1, 0) = XC
                         ValoriLon(ContaPosizione - 1, 1) = XE
 
@@ -292,8 +295,8 @@ Public Class GeoidesMobile
                         If ElaborazioneXEE = True Then
                             Posizione = RigaSotto * QuadroX + ColDestra - 1
                             ContaPosizione += 1
-                            ValoriLat(ContaPosizione - 1, 0) = YE
-                            ValoriLat(ContaPosizione - 1, 1) = YEE
+                            ValoriLat(ContaPosizione - 1, 0) = YSotto(0)
+                            ValoriLat(ContaPosizione - 1, 1) = YSotto(1)
                             ValoriLon(ContaPosizione - 1, 0) = XE
                             ValoriLon(ContaPosizione - 1, 1) = XEE
 
@@ -317,13 +320,13 @@ Public Class GeoidesMobile
             'FINE LETTURA DATI
             'LETTURA VALORE
             If Rovescio = True Then
-                ' QL and QG become offsets inside the cell, measured from the node of Valore1 in
-                ' the same direction as the row count.
-                QL = LatMax - NumRiga * Dlat - Latitudine
+                ' QL and QG become offsets inside the cell whose values are used, measured from the
+                ' node of Valore1 in the same direction as the row count.
+                QL = ValoriLat(PosizioneCasella - 1, 1) - Latitudine
             Else
-                QL = Latitudine - LatMin - NumRiga * Dlat
+                QL = Latitudine - ValoriLat(PosizioneCasella - 1, 0)
             End If
-            QG = QL1 - (NumCol - 1) * DLon
+            QG = QL1 - (ValoriLon(PosizioneCasella - 1, 0) - LonMin)
 
             ' Errori counts the usable corner values, not the errors. A node equal to ValoreErrato
             ' is left out.
@@ -403,6 +406,8 @@ Public Class GeoidesMobile
             Contatore -= 1
         End While
         FileEGM = False
+        ' A new grid starts with an empty cell cache.
+        PosizioneInGeo = -1
         ' The name test covers the whole path, so a folder named EGM2008 also selects this branch.
         If InStr(UCase(Filep), "EGM2008") > 0 Then
             LatMin = -90
@@ -410,9 +415,9 @@ Public Class GeoidesMobile
             LonMin = 0
             LonMax = 360
             Offset_1 = 0
-            ' EGM2008 binaries carry no header. Values start at byte 0, and rows run from LatMax
-            ' southward.
-            Offset_2 = 0
+            ' EGM2008 binaries carry no header. Each row sits between two 4-byte record-length
+            ' words, so values start at byte 4, and rows run from LatMax southward.
+            Offset_2 = 4
             Rovescio = True
             FileEGM = True
             FileNew = Filep
