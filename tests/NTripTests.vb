@@ -81,7 +81,22 @@ Public Class NTripTests
         Return n
     End Function
 
+    ''' <summary>Runs azione with an Italian current culture, whose decimal separator is a comma.</summary>
+    Shared Sub InItaliano(ByVal azione As Action)
+        Dim cultura = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("it-IT")
+        Try
+            azione()
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = cultura
+        End Try
+    End Sub
+
     <Fact> Sub SourceTable_FromCaster()
+        InItaliano(AddressOf TabellaDalCaster)
+    End Sub
+
+    Sub TabellaDalCaster()
         Dim n = Client(NTrip.TypeConnection.NTrip, Caster.PortaCaster)
         Assert.Equal(1, n.GetCasters("test"))
         Dim s = Assert.Single(n.Info)
@@ -96,6 +111,10 @@ Public Class NTripTests
     End Sub
 
     <Fact> Sub SourceTable_RecordsOfEachType()
+        InItaliano(AddressOf RecordDiOgniTipo)
+    End Sub
+
+    Sub RecordDiOgniTipo()
         Dim tabella = "CAS;caster.example;2101;Caster;Op;0;ITA;45.0;9.0;none;0;misc" & vbCrLf &
             "NET;RETE;Op;B;N;http://a;http://b;http://c;none" & vbCrLf &
             "XYZ;unknown" & vbCrLf &
@@ -105,6 +124,8 @@ Public Class NTripTests
         n.ComposizioneMountpoint(tabella, elenco)
         Assert.Equal("CAS NET STR", String.Join(" ", elenco.Cast(Of NTrip.NTripInfo).Select(Function(i) i.type)))
         Assert.Equal(2101, CType(elenco(0), NTrip.NTripInfo).port)
+        Assert.Equal(45.0, CType(elenco(0), NTrip.NTripInfo).latitude)
+        Assert.Equal(9.0, CType(elenco(0), NTrip.NTripInfo).longitude)
         Assert.Equal("RETE", CType(elenco(1), NTrip.NTripInfo).identifier)
         Assert.Equal("M1", CType(elenco(2), NTrip.NTripInfo).mountpoint)
     End Sub

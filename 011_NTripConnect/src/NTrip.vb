@@ -452,8 +452,8 @@ Public Class NTrip
             item.nav_system = token(6)                           'Navigation data system (GPS, Glonass, Compass, Galileo)
             item.network = token(7)                              'Network, if a part of one
             item.country = token(8)                              'Country name where the base station is located
-            item.latitude = Double.Parse(token(9))               'Latitude
-            item.longitude = Double.Parse(token(10))             'Longitude
+            item.latitude = Double.Parse(token(9), Globalization.CultureInfo.InvariantCulture) 'Latitude
+            item.longitude = Double.Parse(token(10), Globalization.CultureInfo.InvariantCulture) 'Longitude
             item.nmea = Integer.Parse(token(11))                 'Indicates le client NMEA (0 No 1 Yes)
             item.solution = Integer.Parse(token(12))             'Indicates if it is Single or Network solution
             item.generator = token(13)                           'Generator type, software/hardware
@@ -504,10 +504,10 @@ Public Class NTrip
             item.country = token(6)
 
             ' Latitude
-            item.latitude = Double.Parse(token(7))
+            item.latitude = Double.Parse(token(7), Globalization.CultureInfo.InvariantCulture)
 
             ' Longitude
-            item.longitude = Double.Parse(token(8))
+            item.longitude = Double.Parse(token(8), Globalization.CultureInfo.InvariantCulture)
 
             ' Fall back host name (or none)
             item.fall_host = token(9)
