@@ -29,9 +29,14 @@ Public Class PhotoSelectionTests
         schermo.ListBoxFotoSelezionate.SelectedIndex = 0
         Premi(schermo, "ImageButtonEliminaUno")
         Assert.Empty(schermo.ListBoxFotoSelezionate.Items)
-        ' The first cell of the second row.
+        ' The first cell of the second row, then the first cell of the first row.
         Clicca(schermo.SmartGridFoto, New Point(10, 60 + 10))
         Premi(schermo, "ImageButtonAssociaFoto")
+        Clicca(schermo.SmartGridFoto, New Point(10, 10))
+        Premi(schermo, "ImageButtonAssociaFoto")
+        ' A photo deleted from the folder leaves the chosen ones too.
+        PremiSi(schermo, "ImageButtonCancellaUnaFoto")
+        Assert.DoesNotContain(nomi(0), schermo.ListBoxNomiFoto.Items.Cast(Of String)())
         Premi(schermo, "ImageButtonConfermaSelezioneFotografie")
         Assert.Equal(DialogResult.OK, schermo.DialogResult)
         Assert.False(schermo.Visible)

@@ -33,6 +33,19 @@ Public Module Schermi
         GetType(Control).GetMethod("OnClick", metodi).Invoke(controllo, {EventArgs.Empty})
     End Sub
 
+    ''' <summary>Clicks the screen's button nome and answers Yes to the message it asks.</summary>
+    Sub PremiSi(ByVal schermo As Form, ByVal nome As String)
+        Using orologio As New Timer With {.Interval = 100}
+            AddHandler orologio.Tick, Sub()
+                                          For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(m) m.Modal).ToList()
+                                              f.DialogResult = DialogResult.Yes
+                                          Next
+                                      End Sub
+            orologio.Start()
+            Premi(schermo, nome)
+        End Using
+    End Sub
+
     ''' <summary>Clicks the screen's button nome.</summary>
     Sub Premi(ByVal schermo As Form, ByVal nome As String)
         CType(schermo.Controls.Find(nome, True).Single(), Button).PerformClick()

@@ -160,6 +160,7 @@ Public Class PhotoSelectionForm
       If cella Is Nothing Then Return
       If MessageBox.Show(Allarme_fotografie_elimina_una, Allarme_fotografie_titolo_elimina_una, MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = DialogResult.Yes Then
          IO.File.Delete(IO.Path.Combine(percorsofoto, ListBoxNomiFoto.Items(indice).ToString()))
+         ListBoxFotoSelezionate.Items.Remove(ListBoxNomiFoto.Items(indice))
          cella = Nothing
          AggiornaFoto()
       End If
@@ -170,6 +171,7 @@ Public Class PhotoSelectionForm
          For Each file In IO.Directory.GetFiles(percorsofoto, "*.jpg")
             IO.File.Delete(file)
          Next
+         ListBoxFotoSelezionate.Items.Clear()
          cella = Nothing
          AggiornaFoto()
       End If
