@@ -11,9 +11,9 @@ Partial Class ColorPickerForm
         MyBase.Dispose(disposing)
     End Sub
 
+    'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
-    'Required by the Windows Form Designer
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.
     'Do not modify it using the code editor.

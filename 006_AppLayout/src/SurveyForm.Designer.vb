@@ -14,9 +14,9 @@ Partial Class SurveyForm
     'Richiesto da Progettazione Windows Form
     Private components As System.ComponentModel.IContainer
 
-    'NOTE: The following procedure is required by the Windows Form Designer
-    'It can be modified using the Windows Form Designer.
-    'Do not modify it using the code editor.
+    'NOTA: la procedura che segue è richiesta da Progettazione Windows Form
+    'Può essere modificata in Progettazione Windows Form.
+    'Non modificarla nel codice sorgente.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.PanelPrincipale = New System.Windows.Forms.Panel
