@@ -2854,7 +2854,7 @@ Public Class Geo
 
             ' Conformal-to-geodetic series coefficients used by the inverse.
             Data9829.C1 = ecc2 / 2 + 5 * ecc4 / 24 + ecc6 / 12 + _
-                            13 * ecc8 / 3600
+                            13 * ecc8 / 360
             Data9829.C2 = 7 * ecc4 / 48 + 29 * ecc6 / 240 + 811 * ecc8 / 11520
             Data9829.C3 = 7 * ecc6 / 120 + 81 * ecc8 / 1120
             Data9829.C4 = 4279 * ecc8 / 161280
