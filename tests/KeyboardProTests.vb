@@ -83,6 +83,8 @@ Public Class KeyboardProTests
             Assert.Equal(170, kb.Bottom)
             kb.Bottom = 300
             Assert.Equal(200, kb.Top)
+            ' The desktop left visible is the strip above the panel.
+            Assert.Equal(New Rectangle(5, 0, 200, 200), kb.VisibleDesktop)
         End Using
     End Sub
 

@@ -71,6 +71,21 @@ namespace Renvaren.Controls.KeyboardPro
 				m_SkinButtons.Dispose();
 			}
 
+			// The forms attached may outlive this instance, so their events stop reaching it.
+			if (disposing)
+			{
+				foreach (IntPtr h in _FormHandles)
+				{
+					Form form = Control.FromHandle(h) as Form;
+					if (form != null)
+					{
+						form.Activated -= new EventHandler(parent_Activated);
+						form.Deactivate -= new EventHandler(parent_Deactivate);
+						form.Closed -= new EventHandler(parent_Closed);
+					}
+				}
+			}
+
 			DestroyPanel();
 
 			if (disposing && components != null) components.Dispose();
@@ -1039,8 +1054,8 @@ namespace Renvaren.Controls.KeyboardPro
 			get
 			{
 				Rectangle r = this.Bounds;
-				r.Height = r.X;
-				r.X = 0;
+				r.Height = r.Y;
+				r.Y = 0;
 				return r;
 			}
 		}
