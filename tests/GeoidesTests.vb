@@ -81,6 +81,19 @@ Public Class GeoidesTests
         Verifica(Binario("nord.geo", 1, 106, True, 400), 400)
     End Sub
 
+    <Fact> Sub GgfGrid_CutOffBeforeItsValues()
+        Dim percorso = Binario("corto.ggf", Nothing, 146, True, 500), quota As Double
+        Using f = File.Open(percorso, FileMode.Open)
+            f.SetLength(146)
+        End Using
+        Assert.True(GeoidesMobile.GeoidesMobile.SetGeoide(percorso))
+        Assert.False(GeoidesMobile.GeoidesMobile.LetturaGeoide(40.7, 10.8, 100, quota))
+        ' Once the values are there, the cell is read from the file, not from the failed read.
+        Binario("corto.ggf", Nothing, 146, True, 500)
+        Assert.True(GeoidesMobile.GeoidesMobile.LetturaGeoide(40.7, 10.8, 100, quota))
+        Assert.Equal(100 - Atteso(500, 40.7, 10.8), quota, 4)
+    End Sub
+
     <Fact> Sub Egm2008Grid_AndUnknownExtension()
         ' NGA's 2.5' world grid from 90 N southward: each row holds 8640 values between two
         ' record-length words. Only the cell east of 0° at row 1079 is filled.

@@ -116,7 +116,7 @@ Public Class GeoidesMobile
                 ' Row NumRiga + 1 lies south of the cell when rows run from LatMax, north otherwise.
                 Dim YSopra() As Double = If(Rovescio, New Double() {YO, YC}, New Double() {YE, YEE})
                 Dim YSotto() As Double = If(Rovescio, New Double() {YE, YEE}, New Double() {YO, YC})
-                Dim File As System.IO.BinaryReader
+                Dim File As System.IO.BinaryReader = Nothing
                 Try
                     Dim GeoFS As System.IO.FileStream = New System.IO.FileStream(FileNew, System.IO.FileMode.Open)
                     File = New System.IO.BinaryReader(GeoFS)
@@ -314,6 +314,10 @@ Public Class GeoidesMobile
                     GeoFS.Close()
                     File.Close()
                 Catch ex As Exception
+                    ' A failed read closes the file and leaves no cache behind.
+                    If File IsNot Nothing Then File.Close()
+                    PosizioneInGeo = -1
+                    Return False
                 End Try
             End If
 
@@ -390,7 +394,7 @@ Public Class GeoidesMobile
 
     ''' <summary>
     ''' Loads the header of the chosen grid into the shared fields. Returns False for an unknown
-    ''' extension or an unreadable text grid.
+    ''' extension, an unreadable text grid or a binary header that can't be read.
     ''' </summary>
     Public Shared Function SetGeoide(ByVal Filep As String) As Boolean
         Dim Sotto As String = ""
@@ -543,15 +547,20 @@ Public Class GeoidesMobile
             File = New System.IO.BinaryReader(GeoFS)
             ' The header at Offset_1 holds LatMin, LatMax, LonMin, LonMax, Dlat and DLon as
             ' Doubles, then the row and column counts as Int32.
-            GeoFS.Position = Offset_1
-            LatMin = File.ReadDouble
-            LatMax = File.ReadDouble
-            LonMin = File.ReadDouble
-            LonMax = File.ReadDouble
-            Dlat = File.ReadDouble
-            DLon = File.ReadDouble
-            QuadroY = File.ReadInt32
-            QuadroX = File.ReadInt32
+            Try
+                GeoFS.Position = Offset_1
+                LatMin = File.ReadDouble
+                LatMax = File.ReadDouble
+                LonMin = File.ReadDouble
+                LonMax = File.ReadDouble
+                Dlat = File.ReadDouble
+                DLon = File.ReadDouble
+                QuadroY = File.ReadInt32
+                QuadroX = File.ReadInt32
+            Catch em As Exception
+                File.Close()
+                Return False
+            End Try
             File.Close()
             GeoFS.Close()
             Return True
@@ -563,21 +572,26 @@ Public Class GeoidesMobile
             Dim GeoFS As System.IO.FileStream = New System.IO.FileStream(FileNew, System.IO.FileMode.Open)
             Dim File As System.IO.BinaryReader
             File = New System.IO.BinaryReader(GeoFS)
-            GeoFS.Position = Offset_1
-            Dim ComodoShort As Int16
-            ComodoShort = File.ReadInt16
-            Rovescio = False
-            ' The Int16 flag at Offset_1 sets the row order. Only the value 1 means rows run from
-            ' LatMax down.
-            If ComodoShort = 1 Then Rovescio = True
-            LatMin = File.ReadDouble
-            LatMax = File.ReadDouble
-            LonMin = File.ReadDouble
-            LonMax = File.ReadDouble
-            Dlat = File.ReadDouble
-            DLon = File.ReadDouble
-            QuadroY = File.ReadInt32
-            QuadroX = File.ReadInt32
+            Try
+                GeoFS.Position = Offset_1
+                Dim ComodoShort As Int16
+                ComodoShort = File.ReadInt16
+                Rovescio = False
+                ' The Int16 flag at Offset_1 sets the row order. Only the value 1 means rows run from
+                ' LatMax down.
+                If ComodoShort = 1 Then Rovescio = True
+                LatMin = File.ReadDouble
+                LatMax = File.ReadDouble
+                LonMin = File.ReadDouble
+                LonMax = File.ReadDouble
+                Dlat = File.ReadDouble
+                DLon = File.ReadDouble
+                QuadroY = File.ReadInt32
+                QuadroX = File.ReadInt32
+            Catch em As Exception
+                File.Close()
+                Return False
+            End Try
             File.Close()
             GeoFS.Close()
             Return True
