@@ -241,8 +241,11 @@ Public Class NTrip
 
 
         Catch ex As Exception
-
+            ' A download cut off by a socket error is no source table.
+            newsock.Close()
+            Return 0
         End Try
+        newsock.Close()
 
 
         Dim Content As Integer = 0
