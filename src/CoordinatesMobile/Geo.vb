@@ -308,7 +308,7 @@ Public Class Geo
     Public Shared Function Lambert2sp_From_Geographic_To_Cartesian(ByVal Asse As Double, ByVal Ecc As Double, ByVal Lo As Double, ByVal No As Double, ByVal Eo As Double, _
                                                                   ByVal F As Double, ByVal L As Double, ByRef Nord As Double, ByRef Est As Double, ByVal S9802 As Lambert2sp)
         Try
-            Dim Ecc2, Theta, r, m1, m2, t1, t2, tf, n, rf, tfin As Double
+            Dim Effe, Theta, r, m1, m2, t1, t2, tf, n, rf, tfin As Double
 
             m1 = S9802.m1
             m2 = S9802.m2
@@ -316,14 +316,13 @@ Public Class Geo
             t2 = S9802.t2
             tf = S9802.tf
             n = S9802.n
-            Ecc2 = S9802.Effe
+            Effe = S9802.Effe
             rf = S9802.rf
 
             ' The same t function as in GetLambert2p, evaluated at the point.
             tfin = Tan(PI / 4 - F / 2) / ((1 - Ecc * Sin(F)) / (1 + Ecc * Sin(F))) ^ (Ecc / 2)
-            ' r = a·Effe·t^n is the cone radius of the point. The local Ecc2 holds Effe here, not
-            ' e².
-            r = Asse * Ecc2 * tfin ^ n
+            ' r = a·Effe·t^n is the cone radius of the point.
+            r = Asse * Effe * tfin ^ n
             ' Angle from the central meridian: the longitude difference scaled by n.
             Theta = n * (L - Lo)
 
@@ -1137,7 +1136,7 @@ Public Class Geo
                                                       ByVal s9806 As Cassini) As Boolean
 
 
-        Dim ecc2, ecc4, ecc8, Mi, Mi1, Ro1 As Double
+        Dim ecc2, E3, E4, Mi, Mi1, Ro1 As Double
         Dim E, Fi1_i, A, Ni1 As Double
 
         Try
@@ -1150,13 +1149,12 @@ Public Class Geo
             ' Rectifying latitude of the footpoint arc.
             Mi1 = Mi / s9806.D
             E = s9806.E1
-            ' Despite the names, ecc4 holds e1³ and ecc8 holds e1⁴. The footpoint series below
-            ' depends on exactly those powers.
-            ecc4 = E * E * E
-            ecc8 = E * E * E * E
+            ' The footpoint series below takes e1³ and e1⁴.
+            E3 = E * E * E
+            E4 = E * E * E * E
 
             ' Footpoint latitude: the latitude whose meridian arc equals Mi.
-            Fi1_i = Mi1 + (3 * E / 2 - 27 * ecc4 / 32) * Sin(2 * Mi1) + (21 * E * E / 16 - 55 * ecc8 / 32) * Sin(4 * Mi1) + 151 * ecc4 / 96 * Sin(6 * Mi1) + 1097 * ecc8 / 512 * Sin(8 * Mi1)
+            Fi1_i = Mi1 + (3 * E / 2 - 27 * E3 / 32) * Sin(2 * Mi1) + (21 * E * E / 16 - 55 * E4 / 32) * Sin(4 * Mi1) + 151 * E3 / 96 * Sin(6 * Mi1) + 1097 * E4 / 512 * Sin(8 * Mi1)
 
             Dim tan2 As Double = Tan(Fi1_i) * Tan(Fi1_i)
             Dim W As Double = ecc2 * Sin(Fi1_i) * Sin(Fi1_i)
@@ -1231,7 +1229,7 @@ Public Class Geo
                                                    ByRef F As Double, _
                                                    ByRef L As Double, ByVal s9806 As Cassini) As Boolean
 
-        Dim ecc2, ecc4, ecc8, Mi, Mi1, Ro1, Ro2, CostanteN As Double
+        Dim ecc2, E3, E4, Mi, Mi1, Ro1, Ro2, CostanteN As Double
         Dim E, Fi1_i, A, Ni1, Sigmaf, DeltaNord As Double
 
         Try
@@ -1254,10 +1252,10 @@ Public Class Geo
             ' Rectifying latitude of the footpoint arc after the cubic correction.
             Mi1 = (Mi + DeltaNord + Sigmaf) / s9806.D
             E = s9806.E1
-            ecc4 = E * E * E
-            ecc8 = E * E * E * E
+            E3 = E * E * E
+            E4 = E * E * E * E
 
-            Fi1_i = Mi1 + (3 * E / 2 - 27 * ecc4 / 32) * Sin(2 * Mi1) + (21 * E * E / 16 - 55 * ecc8 / 32) * Sin(4 * Mi1) + 151 * ecc4 / 96 * Sin(6 * Mi1) + 1097 * ecc8 / 512 * Sin(8 * Mi1)
+            Fi1_i = Mi1 + (3 * E / 2 - 27 * E3 / 32) * Sin(2 * Mi1) + (21 * E * E / 16 - 55 * E4 / 32) * Sin(4 * Mi1) + 151 * E3 / 96 * Sin(6 * Mi1) + 1097 * E4 / 512 * Sin(8 * Mi1)
 
             Dim tan2 As Double = Tan(Fi1_i) * Tan(Fi1_i)
             Dim W As Double = ecc2 * Sin(Fi1_i) * Sin(Fi1_i)
@@ -1370,9 +1368,8 @@ Public Class Geo
             Dim K, senh8, B, csiA As Double
             Dim cosh8 As Double
 
-            ' This local n holds s9807.B, the rectifying radius, and not s9807.n. The inverse
-            ' functions use n for the third flattening instead.
-            Dim n As Double = s9807.B
+            ' BRect is s9807.B, the rectifying radius.
+            Dim BRect As Double = s9807.B
             Dim Sigmaa1 As Double
             Dim Sigmaa2 As Double
             Dim Sigmaa3 As Double
@@ -1454,8 +1451,8 @@ Public Class Geo
             csiA = (B + Sigmaa5 + Sigmaa6 + Sigmaa7 + Sigmaa8)
 
             ' k0 scales the series result; Est grows eastward from E0.
-            Est = (E0 + k0 * n * csiA)
-            Nord = (N0 + k0 * (n * SigmaSigma - X1))
+            Est = (E0 + k0 * BRect * csiA)
+            Nord = (N0 + k0 * (BRect * SigmaSigma - X1))
 
             Return True
         Catch ex As Exception
@@ -1579,7 +1576,7 @@ Public Class Geo
             Dim K, senh8, Beta, csiA As Double
             Dim cosh8 As Double
 
-            Dim n As Double = s9807.B
+            Dim BRect As Double = s9807.B
             Dim Sigmaa1 As Double
             Dim Sigmaa2 As Double
             Dim Sigmaa3 As Double
@@ -1657,8 +1654,8 @@ Public Class Geo
             csiA = (Beta + Sigmaa5 + Sigmaa6 + Sigmaa7 + Sigmaa8)
 
             ' Westing and southing grow opposite to the easting and northing of the east/north form.
-            Ovest = (E0 - k0 * n * csiA)
-            Sud = (N0 - k0 * (n * SigmaSigma - X1))
+            Ovest = (E0 - k0 * BRect * csiA)
+            Sud = (N0 - k0 * (BRect * SigmaSigma - X1))
 
             Return True
         Catch ex As Exception
@@ -2226,9 +2223,9 @@ Public Class Geo
             SommaComplex(Yt, Xt, Xtq)
             Xt = Xtq
 
-            ' The starting value is Z / (Z + D·Z³). DivideConmplex takes Yt as the numerator and
+            ' The starting value is Z / (Z + D·Z³). DivideComplex takes Yt as the numerator and
             ' Xt as the divisor.
-            DivideConmplex(Yt, Xt, Xtq)
+            DivideComplex(Yt, Xt, Xtq)
 
             YY = Xtq.Reale
             HZ = Xtq.Immag
@@ -2286,7 +2283,7 @@ Public Class Geo
                 Xtq.Immag = 3 * Xtq.Immag
                 Xt = Xtq
 
-                DivideConmplex(Xqt, Xt, B1)
+                DivideComplex(Xqt, Xt, B1)
 
                 If FlagT Then
                     Exit For
@@ -4021,7 +4018,7 @@ Public Class Geo
     ''' <summary>
     ''' Divides ComplexIn1 by ComplexIn2: (a + bi)/(c + di) = (a + bi)(c − di)/(c² + d²).
     ''' </summary>
-    Public Shared Function DivideConmplex(ByVal ComplexIn1 As Complex, ByVal ComplexIn2 As Complex, ByRef ComplexOut As Complex) As Boolean
+    Public Shared Function DivideComplex(ByVal ComplexIn1 As Complex, ByVal ComplexIn2 As Complex, ByRef ComplexOut As Complex) As Boolean
         Dim A As Double = ComplexIn1.Reale
         Dim c As Double = ComplexIn2.Reale
         Dim b As Double = ComplexIn1.Immag
