@@ -163,7 +163,7 @@ namespace Renvaren.Controls.KeyboardPro
 		private Point _PlacementPoint = Point.Empty;
 
 		private IntPtr _Panel = IntPtr.Zero;
-		private bool _VisibileAtForm = false;
+		private bool _VisibleAtForm = false;
 		private List<IntPtr> _FormHandles = new List<IntPtr>();
 		private Size _Size = new Size(0, 0);
 		private bool _FormDisableFxEdit = DefaultDisableFxEdit;
@@ -311,7 +311,7 @@ namespace Renvaren.Controls.KeyboardPro
 		{
 			Activate();
 
-			bool v = _VisibileAtForm;
+			bool v = _VisibleAtForm;
 			if (v != this.Visible)
 			{
 				Show(v);
@@ -385,7 +385,7 @@ namespace Renvaren.Controls.KeyboardPro
 			{
 				throw new System.InvalidOperationException("KeyboardPro component window was not created.\n Call \"Attach\" method first or pass a Form object into the constructor.");
 			}
-			_VisibileAtForm = show;
+			_VisibleAtForm = show;
 			bool oldvis = _Visible;
 
             if (show)
@@ -732,7 +732,7 @@ namespace Renvaren.Controls.KeyboardPro
 			{
 				// The getter also refreshes the static and per-form visibility flags from the real
 				// window state.
-				return _Visible = (this._VisibileAtForm = _Panel != IntPtr.Zero && KeyboardProWrapper.IsWindowVisible(_Panel) != 0);
+				return _Visible = (this._VisibleAtForm = _Panel != IntPtr.Zero && KeyboardProWrapper.IsWindowVisible(_Panel) != 0);
 			}
 			set
 			{
