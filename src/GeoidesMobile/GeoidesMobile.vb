@@ -332,38 +332,37 @@ Public Class GeoidesMobile
             End If
             QG = QL1 - (ValoriLon(PosizioneCasella - 1, 0) - LonMin)
 
-            ' Errori counts the usable corner values, not the errors. A node equal to ValoreErrato
-            ' is left out.
-            Dim Errori As Integer = 0
+            ' Validi counts the usable corner values. A node equal to ValoreErrato is left out.
+            Dim Validi As Integer = 0
             Dim TotValori As Single = 0
             Dim Valore1, Valore2, Valore3, Valore4 As Single
             Dim ValoreFinale As Double
             Valore1 = ValoriCasella(PosizioneCasella - 1, 0)
             If Valore1 = ValoreErrato Then
             Else
-                Errori = Errori + 1
+                Validi = Validi + 1
                 TotValori = TotValori + Valore1
             End If
             Valore2 = ValoriCasella(PosizioneCasella - 1, 1)
             If Valore2 = ValoreErrato Then
             Else
-                Errori = Errori + 1
+                Validi = Validi + 1
                 TotValori = TotValori + Valore2
             End If
             Valore3 = ValoriCasella(PosizioneCasella - 1, 2)
             If Valore3 = ValoreErrato Then
             Else
-                Errori = Errori + 1
+                Validi = Validi + 1
                 TotValori = TotValori + Valore3
             End If
             Valore4 = ValoriCasella(PosizioneCasella - 1, 3)
             If Valore4 = ValoreErrato Then
             Else
-                Errori = Errori + 1
+                Validi = Validi + 1
                 TotValori = TotValori + Valore4
             End If
 
-            If Errori = 4 Then
+            If Validi = 4 Then
                 Dim A, B, C, D As Double
                 A = (Valore2 - Valore1) / DLon
                 B = (Valore3 - Valore1) / Dlat
@@ -378,8 +377,8 @@ Public Class GeoidesMobile
             Else
                 ' With one to three nodes missing, the plain mean of the valid ones is used. With
                 ' none, Quota is 0 and the function still returns True.
-                If Errori > 0 Then
-                    ValoreFinale = TotValori / Errori
+                If Validi > 0 Then
+                    ValoreFinale = TotValori / Validi
                     Quota = Altitudine - ValoreFinale
                 Else
                     Quota = 0
@@ -397,14 +396,14 @@ Public Class GeoidesMobile
     ''' extension, an unreadable text grid or a binary header that can't be read.
     ''' </summary>
     Public Shared Function SetGeoide(ByVal Filep As String) As Boolean
-        Dim Sotto As String = ""
+        Dim Estensione As String = ""
         Dim Contatore As Integer
         Contatore = Len(Filep)
-        ' Sotto is the extension from the last dot, lowercased. A path without a dot matches no
-        ' branch and gives False.
+        ' Estensione is the extension from the last dot, lowercased. A path without a dot matches
+        ' no branch and gives False.
         While Contatore >= 1
             If Mid(Filep, Contatore, 1) = "." Then
-                Sotto = LCase(Mid(Filep, Contatore))
+                Estensione = LCase(Mid(Filep, Contatore))
                 Exit While
             End If
             Contatore -= 1
@@ -425,13 +424,13 @@ Public Class GeoidesMobile
             Rovescio = True
             FileEGM = True
             FileNew = Filep
-            If Sotto = ".1x1" Then
+            If Estensione = ".1x1" Then
                 QuadroY = 10801
                 QuadroX = 21602
                 Dlat = 1 / 60
                 DLon = 1 / 60
                 Return True
-            ElseIf Sotto = ".2_5" Then
+            ElseIf Estensione = ".2_5" Then
                 QuadroY = 4321
                 QuadroX = 8642
                 Dlat = 2.5 / 60
@@ -440,7 +439,7 @@ Public Class GeoidesMobile
             Else
                 Return False
             End If
-        ElseIf Sotto = ".grd" Or Sotto = ".gsf" Then
+        ElseIf Estensione = ".grd" Or Estensione = ".gsf" Then
             Dim percorso As String = ""
             Contatore = Len(Filep)
             While Contatore >= 1
@@ -533,7 +532,7 @@ Public Class GeoidesMobile
             Offset_2 = 56
             Rovescio = False
             Return True
-        ElseIf Sotto = ".ggf" Then
+        ElseIf Estensione = ".ggf" Then
             FileNew = Filep
             Offset_1 = 48
             Offset_2 = 146
@@ -564,7 +563,7 @@ Public Class GeoidesMobile
             File.Close()
             GeoFS.Close()
             Return True
-        ElseIf Sotto = ".geo" Then
+        ElseIf Estensione = ".geo" Then
             FileNew = Filep
 
             Offset_1 = 48
