@@ -12,39 +12,39 @@ Partial Public Class ConnectionSettingsForm
         ''' parameterless constructor.
         ''' </summary>
         Private StructSize As Int32
-        Public Kind As ConnectionFlags = 0
-        Public Flags As ConnectionModes = 0
+        Public Params As ConnectionParams = 0
+        Public Flags As ProxyFlags = 0
         Public Priority As ConnectionPriority = 0
-        Public ResultCode As Int32 = 0
-        Public Attempts As Int32 = 0
-        Public ConnectionGuid As Guid = Guid.Empty
-        Public ConnectionHandle As IntPtr = IntPtr.Zero
-        Public Timeout As UInt32 = 0
-        Public Retries As Int32 = 0
-        Public Bandwidth As UInt32 = 0
-        Public Cost As UInt32 = 0
-        Public Mask As UInt32 = 0
+        Public Exclusive As Int32 = 0
+        Public Disabled As Int32 = 0
+        Public DestinationNetwork As Guid = Guid.Empty
+        Public Window As IntPtr = IntPtr.Zero
+        Public Message As UInt32 = 0
+        Public MessageParam As Int32 = 0
+        Public MaxCost As UInt32 = 0
+        Public MinReceiveBandwidth As UInt32 = 0
+        Public MaxConnectionLatency As UInt32 = 0
         Public Sub New()
             ' The size field comes from the managed layout, so it stays right when fields change;
             ' every other constructor reaches here through Me.New().
             StructSize = Marshal.SizeOf(GetType(ConnectionInfo))
         End Sub
-        Public Sub New(ByVal connectionGuid As Guid, ByVal priority As ConnectionPriority, ByVal modes As ConnectionModes)
+        Public Sub New(ByVal destinationNetwork As Guid, ByVal priority As ConnectionPriority, ByVal proxy As ProxyFlags)
             Me.New()
-            Me.ConnectionGuid = connectionGuid
-            Kind = ConnectionFlags.Direct
+            Me.DestinationNetwork = destinationNetwork
+            Params = ConnectionParams.DestinationNetwork
             Me.Priority = priority
-            Flags = modes
+            Flags = proxy
         End Sub
         ''' <summary>
-        ''' Chained defaults: this overload uses ConnectionModes.None, the single-argument one also
-        ''' uses ConnectionPriority.Default, and all of them set Kind to Direct.
+        ''' Chained defaults: this overload uses ProxyFlags.None, the single-argument one also uses
+        ''' ConnectionPriority.UserInteractive, and all of them set Params to DestinationNetwork.
         ''' </summary>
-        Public Sub New(ByVal connectionGuid As Guid, ByVal priority As ConnectionPriority)
-            Me.New(connectionGuid, priority, ConnectionModes.None)
+        Public Sub New(ByVal destinationNetwork As Guid, ByVal priority As ConnectionPriority)
+            Me.New(destinationNetwork, priority, ProxyFlags.None)
         End Sub
-        Public Sub New(ByVal connectionGuid As Guid)
-            Me.New(connectionGuid, ConnectionPriority.Default)
+        Public Sub New(ByVal destinationNetwork As Guid)
+            Me.New(destinationNetwork, ConnectionPriority.UserInteractive)
         End Sub
     End Class
 
@@ -52,28 +52,28 @@ Partial Public Class ConnectionSettingsForm
     ''' Flags values are single bits, so they can be combined with Or; a new member needs the next
     ''' unused power of two.
     ''' </summary>
-    <Flags()> Private Enum ConnectionFlags As Integer
-        Direct = 1
-        Proxied = 2
-        [Shared] = 4
-        Dedicated = 8
+    <Flags()> Private Enum ConnectionParams As Integer
+        DestinationNetwork = 1
+        MaxCost = 2
+        MinReceiveBandwidth = 4
+        MaxConnectionLatency = 8
     End Enum
 
-    <Flags()> Private Enum ConnectionModes As Integer
+    <Flags()> Private Enum ProxyFlags As Integer
         None = 0
-        Read = 1
-        Write = 2
-        Modify = 4
-        Delete = 8
+        Http = 1
+        Wap = 2
+        Socks4 = 4
+        Socks5 = 8
     End Enum
 
     ''' <summary>
     ''' These priorities are separate values, not bit flags, and should not be combined.
     ''' </summary>
     Private Enum ConnectionPriority As Integer
-        [Default] = &H8000
-        Prompt = &H200
-        Silent = &H8
+        UserInteractive = &H8000
+        HighPriorityBackground = &H200
+        LowBackground = &H8
     End Enum
 
     ''' <summary>
@@ -81,34 +81,34 @@ Partial Public Class ConnectionSettingsForm
     ''' &amp;H81.
     ''' </summary>
     Private Enum ConnectionStatus
-        Disconnected = 0
-        Connecting = &H10
-        Connected = &H11
-        Authenticating = &H20
-        Authenticated = &H21
-        Negotiating = &H22
-        Ready = &H23
-        Busy = &H24
-        Idle = &H25
-        Dropped = &H26
-        TimedOut = &H27
-        [Error] = &H28
-        Cancelled = &H29
-        Suspended = &H2A
-        Resuming = &H2B
-        Closing = &H2C
+        Unknown = 0
+        Connected = &H10
+        Suspended = &H11
+        Disconnected = &H20
+        ConnectionFailed = &H21
+        ConnectionCanceled = &H22
+        ConnectionDisabled = &H23
+        NoPathToDestination = &H24
+        WaitingForPath = &H25
+        WaitingForPhone = &H26
+        PhoneOff = &H27
+        ExclusiveConflict = &H28
+        NoResources = &H29
+        ConnectionLinkFailed = &H2A
+        AuthenticationFailed = &H2B
+        NoPathWithProperty = &H2C
 
-        Closed = &H40
-        Unreachable = &H41
-        Unknown = &H42
+        WaitingConnection = &H40
+        WaitingForResource = &H41
+        WaitingForNetwork = &H42
 
-        Pending = &H80
-        Queued = &H81
+        WaitingDisconnection = &H80
+        WaitingConnectionAbort = &H81
     End Enum
 
-    Private Enum ConnectionReferenceKind
-        ByName = 0
-        ById = 1
+    Private Enum ConnectionReferenceType
+        Nap = 0
+        Proxy = 1
     End Enum
 
 
@@ -132,7 +132,7 @@ Partial Public Class ConnectionSettingsForm
     Private Shared Function ConnMgrConnectionStatus(ByVal hConnection As IntPtr, ByRef pdwStatus As ConnectionStatus) As Integer
     End Function
     <DllImport("CellCore.dll")> _
-    Private Shared Function ConnMgrMapConRef(ByVal dwParam As ConnectionReferenceKind, ByVal szName As String, ByRef pguid As Guid) As Integer
+    Private Shared Function ConnMgrMapConRef(ByVal dwParam As ConnectionReferenceType, ByVal szName As String, ByRef pguid As Guid) As Integer
     End Function
 
 
