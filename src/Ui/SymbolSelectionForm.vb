@@ -30,11 +30,11 @@ Public Class SymbolSelectionForm
     Dim TestoCodice As String
     Dim LetturaTag As String = EmbeddedResources.GetString(1990)
     Dim TestoTag As String
-    Dim StringaUnicode As Bitmap
+    Dim StrisciaSimboli As Bitmap
     Dim ConterTabellaV As Integer
     Dim VToInserire() As String
     Dim attuale As CultureInfo
-    Dim UsaSimbolo As Rectangle
+    Dim RiquadroSimbolo As Rectangle
     Dim ValoreTag As String
     Dim ValoreTest As String
     Dim ConterLoop As Integer
@@ -81,13 +81,13 @@ Public Class SymbolSelectionForm
     Private Sub SymbolSelectionForm_Load(ByVal sender As Object, ByVal e As EventArgs)
         ' The symbols side by side, in one bitmap that SymbolPictureBox_Paint draws.
         Dim w = LarghezzaSimbolo()
-        StringaUnicode = New Bitmap(Math.Max(1, SymbolImageList.Images.Count * w), SymbolImageList.ImageSize.Height + 4)
-        Using g = Graphics.FromImage(StringaUnicode)
+        StrisciaSimboli = New Bitmap(Math.Max(1, SymbolImageList.Images.Count * w), SymbolImageList.ImageSize.Height + 4)
+        Using g = Graphics.FromImage(StrisciaSimboli)
             For i = 0 To SymbolImageList.Images.Count - 1
                 g.DrawImage(SymbolImageList.Images(i), i * w + 2, 2)
             Next
         End Using
-        SymbolPictureBox.Size = StringaUnicode.Size
+        SymbolPictureBox.Size = StrisciaSimboli.Size
         ' The icons eight to a row, their names in ImageListBox.
         Dim riga As New List(Of Object)
         For i = 0 To ImageSourceList.Images.Count - 1
@@ -102,8 +102,8 @@ Public Class SymbolSelectionForm
     End Sub
 
     Private Sub SymbolPictureBox_Paint(ByVal sender As Object, ByVal e As PaintEventArgs)
-        If StringaUnicode IsNot Nothing Then e.Graphics.DrawImage(StringaUnicode, 0, 0)
-        If Not UsaSimbolo.IsEmpty Then e.Graphics.DrawRectangle(Pens.Red, UsaSimbolo)
+        If StrisciaSimboli IsNot Nothing Then e.Graphics.DrawImage(StrisciaSimboli, 0, 0)
+        If Not RiquadroSimbolo.IsEmpty Then e.Graphics.DrawRectangle(Pens.Red, RiquadroSimbolo)
     End Sub
 
     Private Sub SymbolPictureBox_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs)
@@ -111,7 +111,7 @@ Public Class SymbolSelectionForm
         Dim i = e.X \ w
         If i < 0 OrElse i >= SymbolImageList.Images.Count Then Return
         IndiceCarattere = i
-        UsaSimbolo = New Rectangle(i * w, 0, w - 1, SymbolPictureBox.Height - 1)
+        RiquadroSimbolo = New Rectangle(i * w, 0, w - 1, SymbolPictureBox.Height - 1)
         SymbolTextBox.Text = SymbolImageList.Images.Keys(i)
         SymbolPictureBox.Invalidate()
     End Sub
@@ -167,8 +167,8 @@ Public Class SymbolSelectionForm
     End Sub
 
     Private Sub SymbolSelectionForm_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
-        If StringaUnicode IsNot Nothing Then StringaUnicode.Dispose()
-        StringaUnicode = Nothing
+        If StrisciaSimboli IsNot Nothing Then StrisciaSimboli.Dispose()
+        StrisciaSimboli = Nothing
     End Sub
 
 End Class
