@@ -125,11 +125,11 @@ Public Class NTrip
             ' In NTrip mode Info must first be filled by a successful GetCasters, since
             ' Info.Length is read here.
             If idxCaster >= Info.Length Then Return Nothing
-            Dim buf As NTripInfo = Info(idxCaster)
+            Dim record As NTripInfo = Info(idxCaster)
 
             ' In the case of a NTrip connection add the command to the buffer
-            If buf.type = NetType.STR Then
-                Buffer = "GET /" & buf.mountpoint & " HTTP/1.1" & vbCrLf
+            If record.type = NetType.STR Then
+                Buffer = "GET /" & record.mountpoint & " HTTP/1.1" & vbCrLf
             Else
                 Return Nothing
             End If
@@ -183,7 +183,6 @@ Public Class NTrip
         End If
 
         Buffer = UserName & ":" & Password
-        ReDim ByteBuffer(Encoding.ASCII.GetByteCount(Buffer) - 1)
         ByteBuffer = System.Text.Encoding.ASCII.GetBytes(Buffer)
 
         Dim EncBuffer As String = Convert.ToBase64String(ByteBuffer, 0, ByteBuffer.Length)
@@ -302,15 +301,14 @@ Public Class NTrip
                 ' headers are dropped.
                 Buffer = Mid$(Buffer, IndexCaster)
 
-                Dim typeArr As New ArrayList
-                ComposizioneMountpoint(Buffer, typeArr)
+                Dim records As New ArrayList
+                ComposizioneMountpoint(Buffer, records)
 
                 Try
 
-                    ReDim Info(typeArr.Count - 1)
-                    For i As Integer = 0 To typeArr.Count - 1
-                        Dim buf As NTripInfo = CType(typeArr(i), NTripInfo)
-                        Info(i) = buf
+                    ReDim Info(records.Count - 1)
+                    For i As Integer = 0 To records.Count - 1
+                        Info(i) = CType(records(i), NTripInfo)
                     Next
                 Catch ex As Exception
                     Return 0
@@ -329,7 +327,7 @@ Public Class NTrip
     '-------------------------------------------------
     '   Composizione della call con i dati di CAS,NET e STR
     '-------------------------------------------------
-    Public Sub ComposizioneMountpoint(ByVal str As String, ByVal typeNTRIP As ArrayList)
+    Public Sub ComposizioneMountpoint(ByVal str As String, ByVal records As ArrayList)
         Dim i As Integer = 0
         Try
             Dim timeWait As Date = Now
@@ -395,11 +393,11 @@ Public Class NTrip
                     ' Records whose first field is not CAS, NET or STR are skipped.
                     Select Case GetNTRIPType(RisArr)
                         Case NetType.STR
-                            ParseSTR(RisArr, typeNTRIP)
+                            ParseSTR(RisArr, records)
                         Case NetType.CAS
-                            ParseCas(RisArr, typeNTRIP)
+                            ParseCas(RisArr, records)
                         Case NetType.NET
-                            ParseNet(RisArr, typeNTRIP)
+                            ParseNet(RisArr, records)
                     End Select
                     ' Parsing is capped at two minutes from the start of this call.
                     If Math.Abs(DateAndTime.DateDiff("s", timeWait, Now)) >= 120 Then
@@ -441,7 +439,7 @@ Public Class NTrip
 
     ' Purpose : Parse reply from Server
     '......................................................................
-    Private Sub ParseSTR(ByVal token() As String, ByVal type As ArrayList)
+    Private Sub ParseSTR(ByVal token() As String, ByVal records As ArrayList)
         Dim item As New NTripInfo
         Try
             item.type = NetType.STR
@@ -474,7 +472,7 @@ Public Class NTrip
         Catch ex As Exception
 
         End Try
-        type.Add(item)
+        records.Add(item)
 
     End Sub
 
@@ -484,7 +482,7 @@ Public Class NTrip
     ' 0;1;2;3
     ' 0=CAS:                       caster name, hostname or IP, port number, operator,
     '.....................................................................
-    Private Sub ParseCas(ByVal token() As String, ByVal type As ArrayList)
+    Private Sub ParseCas(ByVal token() As String, ByVal records As ArrayList)
         Dim item As New NTripInfo
         Try
             item.type = NetType.CAS
@@ -528,7 +526,7 @@ Public Class NTrip
         Catch ex As Exception
 
         End Try
-        type.Add(item)
+        records.Add(item)
     End Sub
 
     '.....................................................................
@@ -537,7 +535,7 @@ Public Class NTrip
     ' 1=NET:   - none
     ' Purpose : Parse reply from Server
     '......................................................................
-    Private Sub ParseNet(ByVal token() As String, ByVal type As ArrayList)
+    Private Sub ParseNet(ByVal token() As String, ByVal records As ArrayList)
         Dim item As New NTripInfo
         Try
             item.type = NetType.NET
@@ -563,7 +561,7 @@ Public Class NTrip
 
         End Try
 
-        type.Add(item)
+        records.Add(item)
     End Sub
 
     ''' <summary>
@@ -573,12 +571,8 @@ Public Class NTrip
 
         Dim enc As System.Text.Encoding = System.Text.Encoding.ASCII
 
-        Dim byteBuffer() As Byte
-        ReDim byteBuffer(enc.GetByteCount(str) - 1)
-        byteBuffer = enc.GetBytes(str)
-        Dim output As String = Convert.ToBase64String(byteBuffer, 0, byteBuffer.Length)
-
-        Return output
+        Dim byteBuffer() As Byte = enc.GetBytes(str)
+        Return Convert.ToBase64String(byteBuffer, 0, byteBuffer.Length)
     End Function
 
 End Class
