@@ -308,13 +308,8 @@ Public Class Geo
     Public Shared Function Lambert2sp_From_Geographic_To_Cartesian(ByVal Asse As Double, ByVal Ecc As Double, ByVal Lo As Double, ByVal No As Double, ByVal Eo As Double, _
                                                                   ByVal F As Double, ByVal L As Double, ByRef Nord As Double, ByRef Est As Double, ByVal S9802 As Lambert2sp)
         Try
-            Dim Effe, Theta, r, m1, m2, t1, t2, tf, n, rf, tfin As Double
+            Dim Effe, Theta, r, n, rf, tfin As Double
 
-            m1 = S9802.m1
-            m2 = S9802.m2
-            t1 = S9802.t1
-            t2 = S9802.t2
-            tf = S9802.tf
             n = S9802.n
             Effe = S9802.Effe
             rf = S9802.rf
@@ -348,14 +343,14 @@ Public Class Geo
                                            ByRef F As Double, _
                                            ByRef L As Double, ByVal S9802 As Lambert2sp) As Boolean
         Try
-            Dim Ecc2, Theta, r, n, rf, re, tfin, dMolt As Double
+            Dim Effe, Theta, r, n, rf, re, tfin, dMolt As Double
             Dim iterazioni As Integer
             n = S9802.n
-            Ecc2 = S9802.Effe
+            Effe = S9802.Effe
             rf = S9802.rf
 
             tfin = Tan(PI / 4 - F / 2) / ((1 - Ecc * Sin(F)) / (1 + Ecc * Sin(F))) ^ (Ecc / 2)
-            r = Asse * Ecc2 * tfin ^ n
+            r = Asse * Effe * tfin ^ n
             ' The radius takes the sign of n, so the ratio under the n-th root below stays
             ' positive for a cone opening the other way.
             If n < 0 Then
@@ -370,7 +365,7 @@ Public Class Geo
 
             re = (dMolt * Sqrt((dX * dX) + (dY * dY)))
             ' Inverts r = a·Effe·t^n to recover t.
-            Dim I1 As Double = (re / (Asse * Ecc2)) ^ (1 / n)
+            Dim I1 As Double = (re / (Asse * Effe)) ^ (1 / n)
 
             ' Inverts Theta = n·(L − Lo). A dY of 0 gives ±Infinity, which Atan turns into ±π/2
             ' without an error.
@@ -429,18 +424,16 @@ Public Class Geo
                                                             ByVal Fattore As Double, ByVal No As Double, ByVal Eo As Double, _
                                                             ByVal F As Double, ByVal L As Double, ByRef Nord As Double, ByRef Est As Double, ByVal s9801 As Lambert1sp) As Boolean
         Try
-            Dim Ecc2, Theta, r, m1, t1, n, rf, tfin As Double
+            Dim Effe, Theta, r, n, rf, tfin As Double
 
-            m1 = s9801.mo
-            t1 = s9801.tf
             n = s9801.n
-            Ecc2 = s9801.Effe
+            Effe = s9801.Effe
             rf = s9801.rf
 
             tfin = Tan(PI / 4 - F / 2) / ((1 - Ecc * Sin(F)) / (1 + Ecc * Sin(F))) ^ (Ecc / 2)
             ' Fattore must be the value given to GetLambert1p; otherwise rf and r disagree and Fo
             ' no longer maps to No.
-            r = Fattore * Asse * Ecc2 * tfin ^ n
+            r = Fattore * Asse * Effe * tfin ^ n
             Theta = n * (L - Lo)
 
             Est = Eo + r * Sin(Theta)
@@ -466,15 +459,15 @@ Public Class Geo
         'F è utilizzato come valore iniziale es.sferico
 
         Try
-            Dim Ecc2, Theta, r, n, rf, Nc, re, tfin As Double
+            Dim Effe, Theta, r, n, rf, Nc, re, tfin As Double
             Dim iterazioni As Integer
 
             n = s9801.n
-            Ecc2 = s9801.Effe
+            Effe = s9801.Effe
             rf = s9801.rf
 
             tfin = Tan(PI / 4 - F / 2) / ((1 - Ecc * Sin(F)) / (1 + Ecc * Sin(F))) ^ (Ecc / 2)
-            r = Fattore * Asse * Ecc2 * tfin ^ n
+            r = Fattore * Asse * Effe * tfin ^ n
             If n < 0 Then
                 Nc = -1
             Else
@@ -486,7 +479,7 @@ Public Class Geo
 
             re = (Nc * Sqrt((dX * dX) + (dY * dY)))
             ' Inverts r = Fattore·a·Effe·t^n.
-            Dim I1 As Double = (re / (Asse * Fattore * Ecc2)) ^ (1 / n)
+            Dim I1 As Double = (re / (Asse * Fattore * Effe)) ^ (1 / n)
             Theta = Atan(dX / dY)
             F = PI / 2 - 2 * Atan(I1)
             For iterazioni = 1 To 3
@@ -508,16 +501,14 @@ Public Class Geo
     ''' </summary>
     Public Shared Function LambertWO_From_Geographic_To_Cartesian(ByVal Asse As Double, ByVal Ecc As Double, ByVal Lo As Double, ByVal Fattore As Double, ByVal No As Double, ByVal Eo As Double, ByVal F As Double, ByVal L As Double, ByRef Nord As Double, ByRef Ovest As Double, ByVal s9801 As Lambert1sp) As Boolean
         Try
-            Dim Ecc2, Theta, r, m1, t1, n, rf, tfin As Double
+            Dim Effe, Theta, r, n, rf, tfin As Double
 
-            m1 = s9801.mo
-            t1 = s9801.tf
             n = s9801.n
-            Ecc2 = s9801.Effe
+            Effe = s9801.Effe
             rf = s9801.rf
 
             tfin = Tan(PI / 4 - F / 2) / ((1 - Ecc * Sin(F)) / (1 + Ecc * Sin(F))) ^ (Ecc / 2)
-            r = Fattore * Asse * Ecc2 * tfin ^ n
+            r = Fattore * Asse * Effe * tfin ^ n
             Theta = n * (L - Lo)
 
             ' The sign is reversed against the east form, so Ovest grows west of Lo.
@@ -542,15 +533,15 @@ Public Class Geo
         'F è utilizzato come valore iniziale es.sferico
 
         Try
-            Dim Ecc2, Theta, r, n, rf, Nc, rs, tfin As Double
+            Dim Effe, Theta, r, n, rf, Nc, rs, tfin As Double
             Dim iterazioni As Integer
 
             n = s9801.n
-            Ecc2 = s9801.Effe
+            Effe = s9801.Effe
             rf = s9801.rf
 
             tfin = Tan(PI / 4 - F / 2) / ((1 - Ecc * Sin(F)) / (1 + Ecc * Sin(F))) ^ (Ecc / 2)
-            r = Fattore * Asse * Ecc2 * tfin ^ n
+            r = Fattore * Asse * Effe * tfin ^ n
 
             If n < 0 Then
                 Nc = -1
@@ -563,7 +554,7 @@ Public Class Geo
             Dim dY As Double = rf - (Nord - No)
 
             rs = (Nc * Sqrt((dX * dX) + (dY * dY)))
-            Dim I1 As Double = (rs / (Asse * Fattore * Ecc2)) ^ (1 / n)
+            Dim I1 As Double = (rs / (Asse * Fattore * Effe)) ^ (1 / n)
             Theta = Atan(dX / dY)
             F = PI / 2 - 2 * Atan(I1)
             For iterazioni = 1 To 3
@@ -685,8 +676,8 @@ Public Class Geo
         Try
             Dim e0 As Double = Est - Eo
             Dim n0 As Double = Nord - No
-            ' This local A is the cone angle, not s9817.A.
-            Dim A As Double = Atan(e0 / (s9817.r0 - n0))
+            ' theta is the cone angle, as in the forward pass.
+            Dim theta As Double = Atan(e0 / (s9817.r0 - n0))
             Dim Nc As Integer
 
             ' The radius takes the sign of Fo, for cones in the southern hemisphere.
@@ -724,7 +715,7 @@ Public Class Geo
 
             F = fi_i - (p_id0 + s9817.s0 - S) / (-S_i) * PI / 180
             ' Undoes theta = (L − Lo)·Sin(Fo).
-            L = Lo + A / Sin(Fo)
+            L = Lo + theta / Sin(Fo)
 
             Return True
         Catch ex As Exception
@@ -744,7 +735,7 @@ Public Class Geo
                                      ByRef Ecc As Double, _
                                      ByRef Structure9819 As Krovak) As Boolean
         Try
-            Dim ecc2, e4 As Double
+            Dim ecc2, cos4 As Double
             Dim data9819 As New Krovak
 
             AsseB = AsseA * (Flat - 1) / Flat
@@ -753,9 +744,9 @@ Public Class Geo
 
             ' A is the radius of the conformal sphere at latitude Fc.
             data9819.A = AsseA * Sqrt(1 - ecc2) / (1 - ecc2 * Sin(Fc) * Sin(Fc))
-            e4 = Cos(Fc) * Cos(Fc) * Cos(Fc) * Cos(Fc)
+            cos4 = Cos(Fc) * Cos(Fc) * Cos(Fc) * Cos(Fc)
             ' B = √(1 + e²·cos⁴Fc/(1 − e²)) scales longitude and latitude onto the sphere.
-            data9819.B = Sqrt(1 + ecc2 * e4 / (1 - ecc2))
+            data9819.B = Sqrt(1 + ecc2 * cos4 / (1 - ecc2))
             ' g0 is Fc carried onto the conformal sphere.
             data9819.g0 = Asin(Sin(Fc) / data9819.B)
             ' t0 makes the forward U equal g0 exactly when F = Fc.
@@ -783,11 +774,9 @@ Public Class Geo
                                                ByVal F As Double, ByVal L As Double, _
                                                ByRef Sud As Double, ByRef Ovest As Double, ByVal s9819 As Krovak) As Boolean
         Try
-            Dim a, b, theta, psi0, g, r, U, V, t, n, psi, gamma As Double
+            Dim b, theta, g, r, U, V, t, n, psi, gamma As Double
 
-            a = s9819.A
             b = s9819.B
-            psi0 = s9819.g0
             t = s9819.t0
             n = s9819.n
             r = s9819.r0
@@ -828,13 +817,10 @@ Public Class Geo
                                                                ByRef F As Double, _
                                                                ByRef L As Double, ByVal s9819 As Krovak) As Boolean
         Try
-            Dim a, b, psi0, psi, theta1, r, V, t As Double, gamma, n, Rs, theta0 As Double
-            Dim e2 As Double = Ecc * Ecc
+            Dim b, U, gamma, r, V, t As Double, psi, n, Rs, theta As Double
             Dim iterazioni As Integer
 
-            a = s9819.A
             b = s9819.B
-            psi0 = s9819.g0
             t = s9819.t0
             n = s9819.n
             r = s9819.r0
@@ -844,21 +830,20 @@ Public Class Geo
 
             ' Rs is the distance from the cone apex, with the same axes as the forward pass.
             Rs = Sqrt(sx * sx + sy * sy)
-            theta1 = Atan(sy / sx)
+            gamma = Atan(sy / sx)
             ' Dividing by Sin(Fp), which equals n, undoes gamma = n·theta.
-            theta0 = theta1 / Sin(Fp)
-            ' This inverts g = r0·Tan(π/4 + Fp/2)^n / Tan(psi/2 + π/4)^n. The value called gamma
-            ' here is the one the forward pass called psi.
-            gamma = 2 * (Atan((r / Rs) ^ (1 / n) * Tan(PI / 4 + Fp / 2)) - PI / 4)
-            ' Rotating back by Ac gives the latitude that the forward pass called U.
-            psi = Asin(Cos(Ac) * Sin(gamma) - Sin(Ac) * Cos(gamma) * Cos(theta0))
-            V = Asin(Cos(gamma) * Sin(theta0) / Cos(psi))
+            theta = gamma / Sin(Fp)
+            ' This inverts g = r0·Tan(π/4 + Fp/2)^n / Tan(psi/2 + π/4)^n.
+            psi = 2 * (Atan((r / Rs) ^ (1 / n) * Tan(PI / 4 + Fp / 2)) - PI / 4)
+            ' Rotating back by Ac gives the latitude U on the conformal sphere.
+            U = Asin(Cos(Ac) * Sin(psi) - Sin(Ac) * Cos(psi) * Cos(theta))
+            V = Asin(Cos(psi) * Sin(theta) / Cos(U))
             ' Spherical start: the eccentricity factor is left out and applied by the passes
             ' below.
-            F = 2 * (Atan(t ^ (-1 / b) * Tan(psi / 2 + PI / 4) ^ (1 / b)) - PI / 4)
+            F = 2 * (Atan(t ^ (-1 / b) * Tan(U / 2 + PI / 4) ^ (1 / b)) - PI / 4)
             ' Three fixed passes with no convergence test.
             For iterazioni = 1 To 3
-                F = 2 * (Atan(t ^ (-1 / b) * Tan(psi / 2 + PI / 4) ^ (1 / b) * ((1 + Ecc * Sin(F)) / (1 - Ecc * Sin(F))) ^ (Ecc / 2)) - PI / 4)
+                F = 2 * (Atan(t ^ (-1 / b) * Tan(U / 2 + PI / 4) ^ (1 / b) * ((1 + Ecc * Sin(F)) / (1 - Ecc * Sin(F))) ^ (Ecc / 2)) - PI / 4)
             Next
 
             ' Undoes V = b·(L0 − L), which measures longitude westward.
@@ -1365,7 +1350,7 @@ Public Class Geo
 
         Try
             Dim tau, U, csiT, Deltacsi As Double
-            Dim K, senh8, B, csiA As Double
+            Dim K, senh8, Eta, csiA As Double
             Dim cosh8 As Double
 
             ' BRect is s9807.B, the rectifying radius.
@@ -1415,18 +1400,18 @@ Public Class Geo
             csilat = Deltacsi
             'FUNZIONI IPERBOLICHE SOSTITUITE CON
             'LA FUNZIONE ATANH=(LOG((1+x)/(1-x)))/(2)
-            B = Log((1 + csilat) / (1 - csilat)) / 2
-            ' B here is atanh(Deltacsi) through the same form. The cosh and sinh terms are
-            ' built from powers of Math.E.
-            cosh1 = (E ^ B + E ^ (-B)) / 2
+            Eta = Log((1 + csilat) / (1 - csilat)) / 2
+            ' Eta is atanh(Deltacsi) through the same form. The cosh and sinh terms are built
+            ' from powers of Math.E.
+            cosh1 = (E ^ Eta + E ^ (-Eta)) / 2
             'FUNZIONI IPERBOLICHE DEL 2 ORDINE
-            cosh2 = (E ^ (2 * B) + E ^ (-(2 * B))) / 2
+            cosh2 = (E ^ (2 * Eta) + E ^ (-(2 * Eta))) / 2
             'FUNZIONI IPERBOLICHE DEL 4 ORDINE
-            cosh4 = (E ^ (4 * B) + E ^ (-(4 * B))) / 2
+            cosh4 = (E ^ (4 * Eta) + E ^ (-(4 * Eta))) / 2
             'FUNZIONI IPERBOLICHE DEL 6 ORDINE
-            cosh6 = (E ^ (6 * B) + E ^ (-(6 * B))) / 2
+            cosh6 = (E ^ (6 * Eta) + E ^ (-(6 * Eta))) / 2
             'FUNZIONI IPERBOLICHE DEL 8 ORDINE
-            cosh8 = (E ^ (8 * B) + E ^ (-(8 * B))) / 2
+            cosh8 = (E ^ (8 * Eta) + E ^ (-(8 * Eta))) / 2
 
             ' Transverse latitude on the conformal sphere, fed to the series below.
             U = Asin(Sin(K) * cosh1)
@@ -1439,16 +1424,16 @@ Public Class Geo
             'equation #35 page 8-2a
             SigmaSigma = (U + Sigmaa1 + Sigmaa2 + Sigmaa3 + Sigmaa4)
 
-            senh2 = (E ^ (2 * B) - E ^ (-(2 * B))) / 2
-            senh4 = (E ^ (4 * B) - E ^ (-(4 * B))) / 2
-            senh6 = (E ^ (6 * B) - E ^ (-(6 * B))) / 2
-            senh8 = (E ^ (8 * B) - E ^ (-(8 * B))) / 2
+            senh2 = (E ^ (2 * Eta) - E ^ (-(2 * Eta))) / 2
+            senh4 = (E ^ (4 * Eta) - E ^ (-(4 * Eta))) / 2
+            senh6 = (E ^ (6 * Eta) - E ^ (-(6 * Eta))) / 2
+            senh8 = (E ^ (8 * Eta) - E ^ (-(8 * Eta))) / 2
             Sigmaa5 = h1 * Cos(2 * U) * senh2
             Sigmaa6 = h2 * Cos(4 * U) * senh4
             Sigmaa7 = h3 * Cos(6 * U) * senh6
             Sigmaa8 = h4 * Cos(8 * U) * senh8
             'equatio 36 page 8-2a
-            csiA = (B + Sigmaa5 + Sigmaa6 + Sigmaa7 + Sigmaa8)
+            csiA = (Eta + Sigmaa5 + Sigmaa6 + Sigmaa7 + Sigmaa8)
 
             ' k0 scales the series result; Est grows eastward from E0.
             Est = (E0 + k0 * BRect * csiA)
@@ -1573,7 +1558,7 @@ Public Class Geo
 
         Try
             Dim tau, U, csiT, Deltacsi As Double
-            Dim K, senh8, Beta, csiA As Double
+            Dim K, senh8, Eta, csiA As Double
             Dim cosh8 As Double
 
             Dim BRect As Double = s9807.B
@@ -1621,16 +1606,16 @@ Public Class Geo
             csilat = Deltacsi
             'FUNZIONI IPERBOLICHE SOSTITUITE CON
             'LA FUNZIONE ATANH=(LOG((1+x)/(1-x)))/(2)
-            Beta = Log((1 + csilat) / (1 - csilat)) / 2
-            cosh1 = (E ^ Beta + E ^ (-Beta)) / 2
+            Eta = Log((1 + csilat) / (1 - csilat)) / 2
+            cosh1 = (E ^ Eta + E ^ (-Eta)) / 2
             'FUNZIONI IPERBOLICHE DEL 2 ORDINE
-            cosh2 = (E ^ (2 * Beta) + E ^ (-(2 * Beta))) / 2
+            cosh2 = (E ^ (2 * Eta) + E ^ (-(2 * Eta))) / 2
             'FUNZIONI IPERBOLICHE DEL 4 ORDINE
-            cosh4 = (E ^ (4 * Beta) + E ^ (-(4 * Beta))) / 2
+            cosh4 = (E ^ (4 * Eta) + E ^ (-(4 * Eta))) / 2
             'FUNZIONI IPERBOLICHE DEL 6 ORDINE
-            cosh6 = (E ^ (6 * Beta) + E ^ (-(6 * Beta))) / 2
+            cosh6 = (E ^ (6 * Eta) + E ^ (-(6 * Eta))) / 2
             'FUNZIONI IPERBOLICHE DEL 8 ORDINE
-            cosh8 = (E ^ (8 * Beta) + E ^ (-(8 * Beta))) / 2
+            cosh8 = (E ^ (8 * Eta) + E ^ (-(8 * Eta))) / 2
 
             U = Asin(Sin(K) * cosh1)
 
@@ -1642,16 +1627,16 @@ Public Class Geo
             'equation #35 page 8-2a
             SigmaSigma = (U + Sigmaa1 + Sigmaa2 + Sigmaa3 + Sigmaa4)
 
-            senh2 = (E ^ (2 * Beta) - E ^ (-(2 * Beta))) / 2
-            senh4 = (E ^ (4 * Beta) - E ^ (-(4 * Beta))) / 2
-            senh6 = (E ^ (6 * Beta) - E ^ (-(6 * Beta))) / 2
-            senh8 = (E ^ (8 * Beta) - E ^ (-(8 * Beta))) / 2
+            senh2 = (E ^ (2 * Eta) - E ^ (-(2 * Eta))) / 2
+            senh4 = (E ^ (4 * Eta) - E ^ (-(4 * Eta))) / 2
+            senh6 = (E ^ (6 * Eta) - E ^ (-(6 * Eta))) / 2
+            senh8 = (E ^ (8 * Eta) - E ^ (-(8 * Eta))) / 2
             Sigmaa5 = h1 * Cos(2 * U) * senh2
             Sigmaa6 = h2 * Cos(4 * U) * senh4
             Sigmaa7 = h3 * Cos(6 * U) * senh6
             Sigmaa8 = h4 * Cos(8 * U) * senh8
             'equatio 36 page 8-2a
-            csiA = (Beta + Sigmaa5 + Sigmaa6 + Sigmaa7 + Sigmaa8)
+            csiA = (Eta + Sigmaa5 + Sigmaa6 + Sigmaa7 + Sigmaa8)
 
             ' Westing and southing grow opposite to the easting and northing of the east/north form.
             Ovest = (E0 - k0 * BRect * csiA)
@@ -1951,7 +1936,7 @@ Public Class Geo
             ' Adds back the centre offset that the forward pass subtracted.
             uu = (Nord - N0) * Cos(ARS) + (Est - E0) * Sin(ARS) + Abs(uc) * Segno
 
-            Qv = 2.718281828459045 ^ (-Bv * vv / Avo)
+            Qv = E ^ (-Bv * vv / Avo)
             Sv = (Qv - 1 / Qv) / 2
             Tv = (Qv + 1 / Qv) / 2
             SinV = Sin(Bv * uu / Avo)
@@ -2041,7 +2026,7 @@ Public Class Geo
             ' No centre offset, matching the forward VA variant.
             uu = (Nord - N0) * Cos(ARS) + (Est - E0) * Sin(ARS)
 
-            Qv = 2.718281828459045 ^ (-Bv * vv / Avo)
+            Qv = E ^ (-Bv * vv / Avo)
             Sv = (Qv - 1 / Qv) / 2
             Tv = (Qv + 1 / Qv) / 2
             SinV = Sin(Bv * uu / Avo)
@@ -2296,7 +2281,7 @@ Public Class Geo
             L2 = -B1.Reale
             ' Inverts U = Log(Tan(π/4 + G1/2)) from the forward pass. The imaginary part of w is
             ' that isometric value, and theta0 is the latitude it came from.
-            theta0 = 2 * Atan(2.718281828459045 ^ (B1.Immag)) - PI / 2
+            theta0 = 2 * Atan(E ^ (B1.Immag)) - PI / 2
 
             HV1 = Cos(theta0) * Cos(L2) * Cos(s9813.Fs) + Cos(theta0) * Sin(L2) * Sin(s9813.Fs)
             HV2 = Sin(theta0)
@@ -2320,7 +2305,7 @@ Public Class Geo
             ' 1/B. This undoes H = C + B·(...) from the forward pass.
             I1As = ((Log(Tan(PI / 4 + G / 2)) - s9813.C) / s9813.B)
 
-            thetaC = 2 * Atan(2.718281828459045 ^ (I1As)) - PI / 2
+            thetaC = 2 * Atan(E ^ (I1As)) - PI / 2
 
             ' Fixed-point iteration from isometric to geodetic latitude, seeded with the spherical
             ' value thetaC. It stops when two passes differ by less than 1e-11 rad, otherwise
@@ -2330,7 +2315,7 @@ Public Class Geo
 
                 A = 1 + Ecc * Sin(thetaC)
                 B = 1 - Ecc * Sin(thetaC)
-                F = 2 * Atan(((A / B) ^ (Ecc / 2)) * 2.718281828459045 ^ (I1As)) - PI / 2
+                F = 2 * Atan(((A / B) ^ (Ecc / 2)) * E ^ (I1As)) - PI / 2
 
                 ' On exit F already holds the latest value; thetaC is only the previous one.
                 If Math.Abs(F - thetaC) < 0.00000000001 Then
@@ -2496,7 +2481,7 @@ Public Class Geo
             ' AS2 is the required isometric latitude, already divided by n.
             AS2 = (0.5) * Log(X / AS1) / n
             ' Spherical first guess; the loop corrects for eccentricity.
-            F = 2 * Atan(2.718281828459045 ^ AS2) - PI / 2
+            F = 2 * Atan(E ^ AS2) - PI / 2
             'equation 11-1 page 11-3
             For ii = 1 To 4
                 Z = 1 - Ecc * Sin(F)
@@ -3728,7 +3713,7 @@ Public Class Geo
             Qt = alfa * Log(Tan(PI / 4 + Fl / 2)) - alfa * Ecc / 2 * _
                 Log((1 + Ecc * Sin(Fl)) / (1 - Ecc * Sin(Fl))) + s9815.K
             ' Latitude on the Gaussian sphere.
-            u = 2 * (Atan(2.718281828459045 ^ Qt) - PI / 4)
+            u = 2 * (Atan(E ^ Qt) - PI / 4)
             Delta = alfa * (Ll - L0)
             'Formula 90 page 15-8
 
