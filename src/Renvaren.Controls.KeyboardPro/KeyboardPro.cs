@@ -311,10 +311,9 @@ namespace Renvaren.Controls.KeyboardPro
 		{
 			Activate();
 
-			bool v = _VisibleAtForm;
-			if (v != this.Visible)
+			if (_VisibleAtForm != this.Visible)
 			{
-				Show(v);
+				Show(_VisibleAtForm);
 			}
 
 			if(_AutoHideSipButton)
